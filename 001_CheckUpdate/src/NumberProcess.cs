@@ -1,0 +1,54 @@
+using System;
+using System.Linq;
+using System.Text;
+
+namespace CheckUpdate
+{
+    public static class NumberProcess
+    {     
+        public static string StringToDigit(this string source)
+        {
+            var result = new StringBuilder();           
+            var digits = source.ToCharArray();          
+            foreach (var digit in digits)
+            {
+                if (Char.IsDigit(digit))
+                {
+                    result.Append(digit);
+                }
+                else
+                {
+                    int c = (int)digit;                   
+                    result.Append(c);                   
+                }
+            }
+            return result.ToString();
+        }
+
+        public static string StringToDigit(this string source, int minLenght, int maxLenght)
+        {
+            if (minLenght > maxLenght)
+            {
+                throw new Exception("minlenght can not be greater than max lenght.");
+            }
+
+            string result = StringToDigit(source);
+
+            if (!(result.Length < maxLenght))
+            {
+                result = result.Substring(0, maxLenght);
+            }
+
+            if (result.Length < minLenght)
+            {
+                var len = minLenght - result.Length;
+                for (int i = 0; i < len; i++)
+                {
+                    result += "0";
+                }
+                return result;
+            }
+            return result;
+        }      
+    }
+}
