@@ -14,7 +14,7 @@ fi
 
 dotnet build Cheque.slnx -nologo -v q
 
-RUNNER="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
+RUNNER="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48"
 XVFB_PID=""
 if [ -z "${DISPLAY:-}" ]; then
   export DISPLAY=:97
@@ -25,7 +25,9 @@ fi
 status=0
 for dll in tests/*/bin/Debug/*.Tests.dll; do
   log=$(mktemp)
-  mono "$RUNNER" "$dll" -noappdomain -nologo | tee "$log" || status=1
+  # The runner is copied beside the tests, so Application.StartupPath is the tests' own folder.
+  cp -n "$RUNNER"/* "$(dirname "$dll")/"
+  mono "$(dirname "$dll")/xunit.console.exe" "$dll" -noappdomain -nologo | tee "$log" || status=1
   grep -qE "Total: [1-9]" "$log" || { echo "no test ran in $dll"; status=1; }
   rm -f "$log"
 done
