@@ -22,13 +22,28 @@ if [ -z "${DISPLAY:-}" ]; then
   trap '[ -n "$XVFB_PID" ] && kill $XVFB_PID' EXIT
   sleep 1
 fi
+# The tests that print go to the printer stand-in (a CUPS PDF queue).
+bash stubs/printer/start.sh
 status=0
 for dll in tests/*/bin/Debug/*.Tests.dll; do
   log=$(mktemp)
   # The runner is copied beside the tests, so Application.StartupPath is the tests' own folder.
   cp -n "$RUNNER"/* "$(dirname "$dll")/"
-  mono "$(dirname "$dll")/xunit.console.exe" "$dll" -noappdomain -nologo | tee "$log" || status=1
-  grep -qE "Total: [1-9]" "$log" || { echo "no test ran in $dll"; status=1; }
+  mono "$(dirname "$dll")/xunit.console.exe" "$dll" -noappdomain -nologo > "$log" 2>&1 &
+  pid=$!
+  # Mono's WinForms may hang at exit, in a finalizer, after the summary: the summary decides, and the runner is
+  # stopped 30 s after it has printed one.
+  for i in $(seq 1800); do
+    kill -0 $pid 2>/dev/null || break
+    if grep -q "Total:" "$log"; then
+      for j in $(seq 30); do kill -0 $pid 2>/dev/null || break; sleep 1; done
+      kill $pid 2>/dev/null; break
+    fi
+    sleep 1
+  done
+  wait $pid 2>/dev/null || true
+  cat "$log"
+  grep -qE "Total: [1-9][0-9]*, Errors: 0, Failed: 0" "$log" || { echo "FAILED or no test ran: $dll"; status=1; }
   rm -f "$log"
 done
 exit $status

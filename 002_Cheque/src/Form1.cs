@@ -3,8 +3,6 @@ using Microsoft.Win32;
 using PersianDateTime;
 using Stimulsoft.Report;
 using Stimulsoft.Report.Components;
-using Stimulsoft.Report.Dictionary;
-using Stimulsoft.Report.Events;
 using System;
 using System.Data.SQLite;
 using System.Diagnostics;
@@ -46,6 +44,11 @@ namespace Cheque
         private const string subkey = "System";
         private const string subkey2 = "RootSetting";
         private string keyName = rootUser + "\\" + subkey + "\\" + subkey2;
+
+        // Read by the Visual Basic screens frmSerial, frmValidMICR and Verif.
+        public static int nbSequentiel;
+        public static string MicrApp;
+        public static string serial;
 
         public Form1()
         {
@@ -796,7 +799,8 @@ namespace Cheque
             cmd.Parameters.AddWithValue("regdate", PersianDateTime.PersianDateTime.Now.ToString("yyyy/MM/dd-hh:mm"));
             // The amount is stored without separators, for 1,250 as "1250".
             cmd.Parameters.AddWithValue("mablagh", TXT_Amount.Text.Replace(",", ""));
-            cmd.Parameters.AddWithValue("sarresid", NUD_Year.Text + "/" + NUD_Month.Text + "/" + NUD_Day.Text);
+            // Zero-padded yyyy/MM/dd, the form GetCheuqeCount compares as text.
+            cmd.Parameters.AddWithValue("sarresid", NUD_Year.Value.ToString("0000") + "/" + NUD_Month.Value.ToString("00") + "/" + NUD_Day.Value.ToString("00"));
             cmd.Parameters.AddWithValue("havale", TXT_Vajh.Text);
             cmd.ExecuteNonQuery();
 

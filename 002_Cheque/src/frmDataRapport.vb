@@ -102,6 +102,11 @@ Public Class frmDataRapport
         ' nbPage is a field that is reset only in Button1_Click, so it counts pages across
         ' PrintPage calls.
         nbPage = nbPage + 1
+        ' Mono prints every page on one Graphics and places text in points whatever its PageUnit:
+        ' points scaled to hundredths of an inch keep the text on its stripe and the Type column on the page.
+        e.Graphics.ResetTransform()
+        e.Graphics.PageUnit = GraphicsUnit.Point
+        e.Graphics.ScaleTransform(0.72, 0.72)
 
         Try
             posY = 100

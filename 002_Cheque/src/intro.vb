@@ -38,6 +38,7 @@ Public Class intro
 
     Private Sub intro_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim o As New frmLoggin
+        o.ShowDialog()
         user = o.userType
         Dim sp As New splash
         ' MdiParent must be set before Show. It works only because the designer makes this form an
@@ -85,6 +86,8 @@ Public Class intro
     Private Sub nettoyage_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles nettoyage.PrintPage
         'Liste de point pour la routine impr..
         Dim ptsTrait(4) As Point
+        ' Mono prints every page on the same Graphics, so the last page's translations are undone first.
+        e.Graphics.ResetTransform()
         ' Index 4 stays at (0,0), repeating the first point, so the shape closes where it starts.
         ptsTrait(0) = New Point(0, 0)
         ptsTrait(1) = New Point(0, 5)

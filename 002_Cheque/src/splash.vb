@@ -232,7 +232,7 @@ Public Class splash
 
     Private Sub Button3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         ' Each click creates a new instance, so repeated clicks open several copies.
-        Dim frmBillet2 As New frmBillet2
+        Dim frmBillet2 As New billets
         ' The new form takes the splash's own MdiParent; when that is Nothing it opens as a
         ' top-level window.
         frmBillet2.MdiParent = MdiParent

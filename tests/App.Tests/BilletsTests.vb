@@ -1,0 +1,250 @@
+Namespace Cheque
+''' <summary>
+''' billets, the ticket numbering window (PERSONALIZATION, NUMBERING): its jobs through the window as
+''' splash opens it, then the rules its print rests on. Prints go to a PostScript file (Mono also
+''' hands it to the default printer), read back page by page with Ghostscript's txtwrite.
+''' </summary>
+Public Class BilletsTests
+    Implements IDisposable
+
+    Shared ReadOnly Dir As String = Application.StartupPath
+    Shared ReadOnly Cfg As String = Path.Combine(Dir, "config.ls")
+    Shared ReadOnly Mdb As String = Path.Combine(Dir, "Data", "Cheques.mdb")
+
+    Public Sub New()
+        Directory.CreateDirectory(Path.Combine(Dir, "Data"))
+        File.Copy(Path.Combine(Dir, "seed", "config.ls"), Cfg, True)
+        File.Copy(Path.Combine(Dir, "seed", "Cheques.mdb"), Mdb, True)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+            f.Dispose()
+        Next
+    End Sub
+
+    Shared Function Open() As billets
+        Dim b As New billets
+        b.Show()
+        Return b
+    End Function
+
+    Shared Function Names(b As billets) As String()
+        Return CType(AppTests.Ctl(b, "listeBillets"), ComboBox).Items.Cast(Of DataRowView)().Select(Function(r) CStr(r("nomBillet"))).ToArray()
+    End Function
+
+    Shared Sub Choose(b As billets, name As String)
+        CType(AppTests.Ctl(b, "listeBillets"), ComboBox).SelectedIndex = Array.IndexOf(Names(b), name)
+    End Sub
+
+    ''' <summary>Clicks the button of that text anywhere in f.</summary>
+    Shared Function Press(f As Control, text As String) As Boolean
+        For Each c As Control In f.Controls
+            If TypeOf c Is Button AndAlso c.Text = text Then CType(c, Button).PerformClick() : Return True
+            If Press(c, text) Then Return True
+        Next
+        Return False
+    End Function
+
+    ''' <summary>Runs act; meanwhile each message box is answered Yes (else OK) and its text kept, and
+    ''' while none shows every other window is handed to answer. Two timers, as a timer does not tick
+    ''' again while its handler waits in a window that the handler opened.</summary>
+    Shared Function Answering(act As Action, Optional answer As Action(Of Form) = Nothing) As List(Of String)
+        Dim seen As New List(Of String), done As New HashSet(Of Form)
+        Dim open = Function() Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Visible AndAlso Not TypeOf f Is billets).ToList()
+        Using boxes As New Timer With {.Interval = 100}, others As New Timer With {.Interval = 100}
+            AddHandler boxes.Tick, Sub()
+                                       For Each box In open().Where(Function(f) f.GetType().Name = "MessageBoxForm" AndAlso done.Add(f))
+                                           seen.Add(CStr(AppTests.Fld(box, "msgbox_text")))
+                                           If Not Press(box, "Yes") Then Press(box, "OK")
+                                       Next
+                                   End Sub
+            AddHandler others.Tick, Sub()
+                                        Dim forms = open()
+                                        If answer IsNot Nothing AndAlso Not forms.Any(Function(f) f.GetType().Name = "MessageBoxForm") Then forms.ForEach(answer)
+                                    End Sub
+            boxes.Start()
+            others.Start()
+            act()
+        End Using
+        Return seen
+    End Function
+
+    ''' <summary>Number 1 alone (number 2 and the text block off) on the sheet given.</summary>
+    Shared Sub Layout(b As billets, tickets As Integer, across As Integer, down As Integer, kind As String, Optional copies As Integer = 1, Optional start As Integer = 1, Optional digits As Integer = 5, Optional prefix As String = "T-", Optional suffix As String = "")
+        Dim values As New Dictionary(Of String, Object) From {{"no2Haut", 0}, {"no2Gauche", 0}, {"textBoxHaut", 0}, {"nbBillets", tickets}, {"nbLarge", across},
+            {"nbHaut", down}, {"typeImpression", kind}, {"nbCopy", copies}, {"noDepart", start}, {"nbChiffre", digits}, {"prefixe", prefix}, {"suffixe", suffix}}
+        For Each v In values
+            AppTests.Ctl(b, v.Key).Text = CStr(v.Value)
+        Next
+    End Sub
+
+    ''' <summary>Clicks PRINT; returns the numbers matching pattern on each printed page, in reading order.</summary>
+    Shared Function Print(b As billets, Optional pattern As String = "T-\d+") As List(Of String())
+        Dim doc = CType(AppTests.Fld(b, "_PrintDocument1"), PrintDocument)
+        Dim ps = Path.GetTempFileName(), pages = ps & ".pages"
+        doc.PrinterSettings.PrintToFile = True
+        doc.PrinterSettings.PrintFileName = ps
+        AppTests.Click(b, "imprim")
+        Directory.CreateDirectory(pages)
+        Using gs = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("gs", "-q -dNOPAUSE -dBATCH -sDEVICE=txtwrite -sOutputFile=" & pages & "/%d.txt " & ps) With {.UseShellExecute = False})
+            gs.WaitForExit()
+        End Using
+        Return Enumerable.Range(1, Directory.GetFiles(pages).Length).Select(Function(i) Text.RegularExpressions.Regex.Matches(File.ReadAllText(Path.Combine(pages, i & ".txt")), pattern).Cast(Of Text.RegularExpressions.Match)().Select(Function(m) m.Value).ToArray()).ToList()
+    End Function
+
+    Shared Function Numbers(first As Integer, last As Integer, Optional [step] As Integer = 1) As String()
+        Dim list As New List(Of String)
+        For n = first To last Step [step]
+            list.Add("T-" & n.ToString("00000"))
+        Next
+        Return list.ToArray()
+    End Function
+
+    ' Job 1: the window lists the records; choosing one shows its values.
+    <Fact> Sub Job1_ListsRecordsAndShowsTheChosenOne()
+        AppTests.Sql(Mdb, "CREATE TEMP TABLE t AS SELECT * FROM Billets; UPDATE t SET id = 2, nomBillet = 'Zeta', nbLarge = 4; INSERT INTO Billets SELECT * FROM t")
+        Using b = Open()
+            Assert.Equal({"Sample ticket", "Zeta"}, Names(b))
+            Assert.Equal("Sample ticket", AppTests.Ctl(b, "listeBillets").Text)
+            Assert.Equal("2", AppTests.Ctl(b, "nbLarge").Text)
+            Choose(b, "Zeta")
+            Assert.Equal("Zeta", AppTests.Ctl(b, "nomBillet").Text)
+            Assert.Equal("4", AppTests.Ctl(b, "nbLarge").Text)
+        End Using
+    End Sub
+
+    ' Job 2: add (an empty name refused), modify and delete, each seen again in a reopened window.
+    <Fact> Sub Job2_AddModifyDeleteAreKeptAfterReopening()
+        Using b = Open()
+            AppTests.Ctl(b, "nbCopy").Text = "3"
+            Dim refused = False
+            Assert.Equal({"You must give a name to the new record."}, Answering(Sub() AppTests.Click(b, "btnAdd"), Sub(f)
+                                                                                                                    If TypeOf f Is newRecName Then
+                                                                                                                        If refused Then f.Controls("newName").Text = "Raffle"
+                                                                                                                        refused = True
+                                                                                                                        Press(f, "OK")
+                                                                                                                    End If
+                                                                                                                End Sub))
+        End Using
+        Using b = Open()
+            Assert.Equal({"Raffle", "Sample ticket"}, Names(b))
+            Choose(b, "Raffle")
+            Assert.Equal("3", AppTests.Ctl(b, "nbCopy").Text)
+            AppTests.Ctl(b, "prefixe").Text = "R-"
+            AppTests.Click(b, "btnMod")
+        End Using
+        Using b = Open()
+            Choose(b, "Raffle")
+            Assert.Equal("R-", AppTests.Ctl(b, "prefixe").Text)
+            Assert.Equal({"Do you want to delete this record?"}, Answering(Sub() AppTests.Click(b, "btnDel")))
+        End Using
+        Using b = Open()
+            Assert.Equal({"Sample ticket"}, Names(b))
+        End Using
+    End Sub
+
+    ' Job 3: the colour, font and image buttons fill the fields and show the choice.
+    <Fact> Sub Job3_ColourFontAndImageButtonsFillFieldsAndShowThem()
+        ' The image alone in a new folder, and Open pressed after a second: Mono's file dialog can hang
+        ' when closed while it still lists a folder.
+        Dim image = Path.Combine(Directory.CreateDirectory(Path.GetTempFileName() & ".d").FullName, "logo.png")
+        Using bmp As New Bitmap(4, 2)
+            bmp.Save(image)
+        End Using
+        Dim ticks = 0
+        Dim okOrOpen = Sub(f As Form)
+                           ticks += 1
+                           If Not Press(f, "OK") AndAlso ticks > 10 Then Press(f, "Open")
+                       End Sub
+        Using b = Open()
+            CType(AppTests.Fld(b, "_ColorDialog1"), ColorDialog).Color = Color.FromArgb(255, 10, 20, 30)
+            Answering(Sub() AppTests.Click(b, "btnCoulNo3"), okOrOpen)
+            Assert.Equal("A='255' R='10' G='20' B='30'", AppTests.Ctl(b, "no3Coul").Text)
+            Assert.Equal(Color.FromArgb(255, 10, 20, 30), AppTests.Ctl(b, "btnCoulNo3").BackColor)
+
+            Dim font = CType(AppTests.Fld(b, "_FontDialog1"), FontDialog)
+            Answering(Sub() AppTests.Click(b, "btnFontTextBox"), okOrOpen)
+            Assert.Equal({font.Font.Name, CStr(font.Font.Size), CStr(CInt(font.Font.Style))}, {"textBoxFontName", "textBoxFontSize", "textBoxFontStyle"}.Select(Function(n) AppTests.Ctl(b, n).Text))
+            Assert.Equal(font.Font, AppTests.Ctl(b, "Rtf1").Font)
+
+            CType(AppTests.Fld(b, "_OpenFileDialog1"), OpenFileDialog).FileName = image
+            Answering(Sub() AppTests.Click(b, "btnImage"), okOrOpen)
+            Assert.Equal(image, AppTests.Ctl(b, "adresseImage").Text)
+            Assert.Equal(New Size(4, 2), CType(AppTests.Ctl(b, "PictureBox1"), PictureBox).Image.Size)
+        End Using
+    End Sub
+
+    ' Job 4: 12 tickets, 3 x 2 a sheet, from 1 with 5 digits and a prefix: two sheets in order.
+    <Fact> Sub Job4_PrintsTwelveTicketsOnTwoSheetsInOrder()
+        Using b = Open()
+            Layout(b, 12, 3, 2, "Normal")
+            Assert.Equal({Numbers(1, 6), Numbers(7, 12)}, Print(b))
+        End Using
+    End Sub
+
+    ' Whole sheets: a part sheet of half or more rounds up, less than half adds one; the last is filled.
+    <Theory, InlineData(7, 2), InlineData(15, 3)>
+    Sub Sheets_CoverEveryTicketAndTheLastIsFilledWhole(tickets As Integer, sheets As Integer)
+        Using b = Open()
+            Layout(b, tickets, 3, 2, "Normal")
+            Dim pages = Print(b)
+            Assert.Equal(sheets, pages.Count)
+            Assert.Equal(Numbers(sheets * 6 - 5, sheets * 6), pages.Last())
+        End Using
+    End Sub
+
+    ' Superimposed: stacked sheets cut together run on, so sheet 1 holds 1, 3, 5 ... and sheet 2 holds 2, 4, 6 ...
+    <Fact> Sub Superimposed_NumbersStepBySheetCount()
+        Using b = Open()
+            Layout(b, 12, 3, 2, "Superimposed")
+            Assert.Equal({Numbers(1, 11, 2), Numbers(2, 12, 2)}, Print(b))
+        End Using
+    End Sub
+
+    ' Copies: each sheet prints nbCopy times with the same numbers, in either order.
+    <Theory, InlineData("Normal"), InlineData("Superimposed")>
+    Sub Copies_RepeatEachSheetWithTheSameNumbers(kind As String)
+        Using b = Open()
+            Layout(b, 12, 3, 2, kind, copies:=2)
+            Dim pages = Print(b)
+            Assert.Equal(4, pages.Count)
+            Assert.Equal(pages(0), pages(1))
+            Assert.Equal(pages(2), pages(3))
+            Assert.NotEqual(pages(0), pages(2))
+        End Using
+    End Sub
+
+    ' Zeros fill the number up to nbChiffre digits, never cut it; prefix and suffix go around it.
+    <Fact> Sub Numbers_PaddedToTheDigitsBetweenPrefixAndSuffix()
+        Using b = Open()
+            Layout(b, 2, 2, 1, "Normal", start:=99, digits:=3, prefix:="A", suffix:="-Z")
+            Assert.Equal({New String() {"A099-Z", "A100-Z"}}, Print(b, "A\d+-Z"))
+        End Using
+    End Sub
+
+    ' The colour a button writes is the colour PrintPage draws the number in.
+    <Fact> Sub Colour_WrittenByTheButtonIsPrinted()
+        Dim blue = Color.FromArgb(255, 0, 128, 255)
+        Using b = Open()
+            Layout(b, 1, 1, 1, "Normal")
+            CType(AppTests.Fld(b, "_ColorDialog1"), ColorDialog).Color = blue
+            Answering(Sub() AppTests.Click(b, "btnCoulNo1"), Sub(f) Press(f, "OK"))
+            Dim preview As New PreviewPrintController
+            CType(AppTests.Fld(b, "_PrintDocument1"), PrintDocument).PrintController = preview
+            AppTests.Click(b, "imprim")
+            Dim page = CType(preview.GetPreviewPageInfo()(0).Image, Bitmap)
+            Assert.Contains(Enumerable.Range(0, page.Width * page.Height \ 4).Select(Function(i) page.GetPixel(i Mod page.Width, i \ page.Width)), Function(c) c.ToArgb() = blue.ToArgb())
+        End Using
+    End Sub
+
+    ' The SQL Server is out of reach: the run is recorded in config.ls for the production report.
+    <Fact> Sub Stats_RunRecordedInConfigWhenServerUnreachable()
+        Using b = Open()
+            Layout(b, 12, 3, 2, "Normal", copies:=2)
+            Print(b)
+        End Using
+        Assert.Equal("1|4|Sample ticket|6|2|Tickets|7", AppTests.Sql(Cfg, "SELECT (date(dateImp) = date('now', 'localtime')) || '|' || nbImpression || '|' || nomJob || '|' || nbCheckPage || '|' || nbCopie || '|' || form || '|' || idClient FROM tblStatImpression"))
+    End Sub
+End Class
+End Namespace
