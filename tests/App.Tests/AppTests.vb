@@ -8,24 +8,9 @@ Namespace Cheque
 ''' made from the build's pristine files in seed/.
 ''' </summary>
 Public Class AppTests
-    Implements IDisposable
+    Inherits AppDataTests
 
     Const Pass As String = "admin"
-    Shared ReadOnly Dir As String = Application.StartupPath
-    Shared ReadOnly Cfg As String = Path.Combine(Dir, "config.ls")
-    Shared ReadOnly Mdb As String = Path.Combine(Dir, "Data", "Cheques.mdb")
-
-    Public Sub New()
-        Directory.CreateDirectory(Path.Combine(Dir, "Data"))
-        File.Copy(Path.Combine(Dir, "seed", "config.ls"), Cfg, True)
-        File.Copy(Path.Combine(Dir, "seed", "Cheques.mdb"), Mdb, True)
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f In Application.OpenForms.Cast(Of Form)().ToList()
-            f.Dispose()
-        Next
-    End Sub
 
     ''' <summary>Runs one statement on a data file; values bind to @0, @1, ...</summary>
     Shared Function Sql(file As String, text As String, ParamArray values() As Object) As Object
@@ -46,30 +31,6 @@ Public Class AppTests
         CType(Ctl(f, name), Button).PerformClick()
     End Sub
 
-    Shared Function Fld(o As Object, name As String) As Object
-        Return o.GetType().GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(o)
-    End Function
-
-    ''' <summary>Runs act; every message box that shows meanwhile is closed and its text returned.
-    ''' answer sees each other open form.</summary>
-    Shared Function Boxes(act As Action, Optional answer As Action(Of Form) = Nothing) As List(Of String)
-        Dim seen As New List(Of String), closed As New HashSet(Of Form)
-        Using t As New Timer With {.Interval = 100}
-            AddHandler t.Tick, Sub()
-                                   For Each f In Application.OpenForms.Cast(Of Form)().ToList()
-                                       If f.GetType().Name = "MessageBoxForm" Then
-                                           If closed.Add(f) Then seen.Add(CStr(Fld(f, "msgbox_text"))) : f.Close()
-                                       ElseIf answer IsNot Nothing Then
-                                           answer(f)
-                                       End If
-                                   Next
-                               End Sub
-            t.Start()
-            act()
-        End Using
-        Return seen
-    End Function
-
     Shared Sub Pump(done As Func(Of Boolean))
         Dim stopAt = Now.AddSeconds(30)
         While Not done() AndAlso Now < stopAt
@@ -81,7 +42,7 @@ Public Class AppTests
     ''' <summary>Starts the MDI window as App.exe does, gives the password and waits for the splash's buttons.</summary>
     Shared Function StartApp() As intro
         Dim main As New intro
-        Assert.Empty(Boxes(Sub() main.Show(), Sub(f)
+        Assert.Empty(Answering(Sub() main.Show(), Sub(f)
                                                    If TypeOf f Is frmLoggin AndAlso f.Visible Then
                                                        Ctl(f, "password").Text = Pass
                                                        Click(f, "btnOk")
@@ -103,7 +64,7 @@ Public Class AppTests
     <Fact> Sub Job2_SplashRunsMessagesShowsButtonsAndStartsTrial()
         Dim messages As New List(Of String)
         Using sp As New splash
-            Assert.Empty(Boxes(Sub()
+            Assert.Empty(Answering(Sub()
                                    sp.Show()
                                    Pump(Function()
                                             If Not messages.Contains(Ctl(sp, "lblMessage").Text) Then messages.Add(Ctl(sp, "lblMessage").Text)
@@ -175,7 +136,7 @@ Public Class AppTests
         f.Show()
         Dim preview As New PreviewPrintController
         CType(Fld(f, "_prodRapport"), PrintDocument).PrintController = preview
-        Assert.Empty(Boxes(Sub() Click(f, "Button1")))
+        Assert.Empty(Answering(Sub() Click(f, "Button1")))
         Return Tuple.Create(f, preview.GetPreviewPageInfo().Length)
     End Function
 
@@ -210,7 +171,7 @@ Public Class AppTests
         Using f As New frmLoggin
             f.Show()
             Ctl(f, "password").Text = "wrong"
-            Assert.Equal({"Invalid password!"}, Boxes(Sub() Click(f, "btnOk")))
+            Assert.Equal({"Invalid password!"}, Answering(Sub() Click(f, "btnOk")))
             Assert.Equal("", Ctl(f, "password").Text)
             Assert.True(f.Visible)
             Ctl(f, "password").Text = Pass
@@ -226,15 +187,15 @@ Public Class AppTests
             Ctl(f, "oldPass").Text = "wrong"
             Ctl(f, "newPass").Text = "n1"
             Ctl(f, "confNewPass").Text = "n1"
-            Assert.Equal({"Invalid password!"}, Boxes(Sub() Click(f, "Button3")))
+            Assert.Equal({"Invalid password!"}, Answering(Sub() Click(f, "Button3")))
             Assert.Equal("", Ctl(f, "oldPass").Text)
             Ctl(f, "oldPass").Text = Pass
             Ctl(f, "confNewPass").Text = "n2"
-            Assert.Equal({"Confirmation incorect!"}, Boxes(Sub() Click(f, "Button3")))
+            Assert.Equal({"Confirmation incorect!"}, Answering(Sub() Click(f, "Button3")))
             Assert.Equal("", Ctl(f, "confNewPass").Text)
             Assert.Equal(Pass, Sql(Cfg, "select pass from pw"))
             Ctl(f, "confNewPass").Text = "n1"
-            Assert.Equal({"Password changed successfully."}, Boxes(Sub() Click(f, "Button3")))
+            Assert.Equal({"Password changed successfully."}, Answering(Sub() Click(f, "Button3")))
         End Using
         Using f As New frmLoggin
             f.Show()
@@ -247,7 +208,7 @@ Public Class AppTests
     <Fact> Sub Trial_PastDateSaysExpiredAndExits()
         Sql(Cfg, "UPDATE tblVers SET date = @0", Today.AddDays(-1))
         Dim sp As New splash
-        Dim said = Boxes(Sub()
+        Dim said = Answering(Sub()
                              sp.Show()
                              Pump(Function() sp.IsDisposed)
                          End Sub)

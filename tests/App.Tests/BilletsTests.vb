@@ -5,23 +5,7 @@ Namespace Cheque
 ''' hands it to the default printer), read back page by page with Ghostscript's txtwrite.
 ''' </summary>
 Public Class BilletsTests
-    Implements IDisposable
-
-    Shared ReadOnly Dir As String = Application.StartupPath
-    Shared ReadOnly Cfg As String = Path.Combine(Dir, "config.ls")
-    Shared ReadOnly Mdb As String = Path.Combine(Dir, "Data", "Cheques.mdb")
-
-    Public Sub New()
-        Directory.CreateDirectory(Path.Combine(Dir, "Data"))
-        File.Copy(Path.Combine(Dir, "seed", "config.ls"), Cfg, True)
-        File.Copy(Path.Combine(Dir, "seed", "Cheques.mdb"), Mdb, True)
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f In Application.OpenForms.Cast(Of Form)().ToList()
-            f.Dispose()
-        Next
-    End Sub
+    Inherits AppDataTests
 
     Shared Function Open() As billets
         Dim b As New billets
@@ -37,39 +21,6 @@ Public Class BilletsTests
         CType(AppTests.Ctl(b, "listeBillets"), ComboBox).SelectedIndex = Array.IndexOf(Names(b), name)
     End Sub
 
-    ''' <summary>Clicks the button of that text anywhere in f.</summary>
-    Shared Function Press(f As Control, text As String) As Boolean
-        For Each c As Control In f.Controls
-            If TypeOf c Is Button AndAlso c.Text = text Then CType(c, Button).PerformClick() : Return True
-            If Press(c, text) Then Return True
-        Next
-        Return False
-    End Function
-
-    ''' <summary>Runs act; meanwhile each message box is answered Yes (else OK) and its text kept, and
-    ''' while none shows every other window is handed to answer. Two timers, as a timer does not tick
-    ''' again while its handler waits in a window that the handler opened.</summary>
-    Shared Function Answering(act As Action, Optional answer As Action(Of Form) = Nothing) As List(Of String)
-        Dim seen As New List(Of String), done As New HashSet(Of Form)
-        Dim open = Function() Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Visible AndAlso Not TypeOf f Is billets).ToList()
-        Using boxes As New Timer With {.Interval = 100}, others As New Timer With {.Interval = 100}
-            AddHandler boxes.Tick, Sub()
-                                       For Each box In open().Where(Function(f) f.GetType().Name = "MessageBoxForm" AndAlso done.Add(f))
-                                           seen.Add(CStr(AppTests.Fld(box, "msgbox_text")))
-                                           If Not Press(box, "Yes") Then Press(box, "OK")
-                                       Next
-                                   End Sub
-            AddHandler others.Tick, Sub()
-                                        Dim forms = open()
-                                        If answer IsNot Nothing AndAlso Not forms.Any(Function(f) f.GetType().Name = "MessageBoxForm") Then forms.ForEach(answer)
-                                    End Sub
-            boxes.Start()
-            others.Start()
-            act()
-        End Using
-        Return seen
-    End Function
-
     ''' <summary>Number 1 alone (number 2 and the text block off) on the sheet given.</summary>
     Shared Sub Layout(b As billets, tickets As Integer, across As Integer, down As Integer, kind As String, Optional copies As Integer = 1, Optional start As Integer = 1, Optional digits As Integer = 5, Optional prefix As String = "T-", Optional suffix As String = "")
         Dim values As New Dictionary(Of String, Object) From {{"no2Haut", 0}, {"no2Gauche", 0}, {"textBoxHaut", 0}, {"nbBillets", tickets}, {"nbLarge", across},
@@ -81,7 +32,7 @@ Public Class BilletsTests
 
     ''' <summary>Clicks PRINT; returns the numbers matching pattern on each printed page, in reading order.</summary>
     Shared Function Print(b As billets, Optional pattern As String = "T-\d+") As List(Of String())
-        Dim doc = CType(AppTests.Fld(b, "_PrintDocument1"), PrintDocument)
+        Dim doc = CType(Fld(b, "_PrintDocument1"), PrintDocument)
         Dim ps = Path.GetTempFileName(), pages = ps & ".pages"
         doc.PrinterSettings.PrintToFile = True
         doc.PrinterSettings.PrintFileName = ps
@@ -158,17 +109,17 @@ Public Class BilletsTests
                            If Not Press(f, "OK") AndAlso ticks > 10 Then Press(f, "Open")
                        End Sub
         Using b = Open()
-            CType(AppTests.Fld(b, "_ColorDialog1"), ColorDialog).Color = Color.FromArgb(255, 10, 20, 30)
+            CType(Fld(b, "_ColorDialog1"), ColorDialog).Color = Color.FromArgb(255, 10, 20, 30)
             Answering(Sub() AppTests.Click(b, "btnCoulNo3"), okOrOpen)
             Assert.Equal("A='255' R='10' G='20' B='30'", AppTests.Ctl(b, "no3Coul").Text)
             Assert.Equal(Color.FromArgb(255, 10, 20, 30), AppTests.Ctl(b, "btnCoulNo3").BackColor)
 
-            Dim font = CType(AppTests.Fld(b, "_FontDialog1"), FontDialog)
+            Dim font = CType(Fld(b, "_FontDialog1"), FontDialog)
             Answering(Sub() AppTests.Click(b, "btnFontTextBox"), okOrOpen)
             Assert.Equal({font.Font.Name, CStr(font.Font.Size), CStr(CInt(font.Font.Style))}, {"textBoxFontName", "textBoxFontSize", "textBoxFontStyle"}.Select(Function(n) AppTests.Ctl(b, n).Text))
             Assert.Equal(font.Font, AppTests.Ctl(b, "Rtf1").Font)
 
-            CType(AppTests.Fld(b, "_OpenFileDialog1"), OpenFileDialog).FileName = image
+            CType(Fld(b, "_OpenFileDialog1"), OpenFileDialog).FileName = image
             Answering(Sub() AppTests.Click(b, "btnImage"), okOrOpen)
             Assert.Equal(image, AppTests.Ctl(b, "adresseImage").Text)
             Assert.Equal(New Size(4, 2), CType(AppTests.Ctl(b, "PictureBox1"), PictureBox).Image.Size)
@@ -228,10 +179,10 @@ Public Class BilletsTests
         Dim blue = Color.FromArgb(255, 0, 128, 255)
         Using b = Open()
             Layout(b, 1, 1, 1, "Normal")
-            CType(AppTests.Fld(b, "_ColorDialog1"), ColorDialog).Color = blue
+            CType(Fld(b, "_ColorDialog1"), ColorDialog).Color = blue
             Answering(Sub() AppTests.Click(b, "btnCoulNo1"), Sub(f) Press(f, "OK"))
             Dim preview As New PreviewPrintController
-            CType(AppTests.Fld(b, "_PrintDocument1"), PrintDocument).PrintController = preview
+            CType(Fld(b, "_PrintDocument1"), PrintDocument).PrintController = preview
             AppTests.Click(b, "imprim")
             Dim page = CType(preview.GetPreviewPageInfo()(0).Image, Bitmap)
             Assert.Contains(Enumerable.Range(0, page.Width * page.Height \ 4).Select(Function(i) page.GetPixel(i Mod page.Width, i \ page.Width)), Function(c) c.ToArgb() = blue.ToArgb())
