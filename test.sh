@@ -16,9 +16,10 @@ dotnet build Cheque.slnx -nologo -v q
 
 RUNNER="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48"
 XVFB_PID=""
+# -noreset: else Xvfb resets when one test run's last window closes and refuses the next run's first one.
 if [ -z "${DISPLAY:-}" ]; then
   export DISPLAY=:97
-  Xvfb $DISPLAY -screen 0 1280x1024x24 >/dev/null 2>&1 & XVFB_PID=$!
+  Xvfb $DISPLAY -screen 0 1280x1024x24 -noreset >/dev/null 2>&1 & XVFB_PID=$!
   trap '[ -n "$XVFB_PID" ] && kill $XVFB_PID' EXIT
   sleep 1
 fi
@@ -37,7 +38,7 @@ for dll in tests/*/bin/Debug/*.Tests.dll; do
     kill -0 $pid 2>/dev/null || break
     if grep -q "Total:" "$log"; then
       for j in $(seq 30); do kill -0 $pid 2>/dev/null || break; sleep 1; done
-      kill $pid 2>/dev/null; break
+      kill $pid 2>/dev/null || true; break
     fi
     sleep 1
   done
