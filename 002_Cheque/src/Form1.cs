@@ -104,7 +104,8 @@ namespace Cheque
         private void Form1_Load(object sender, EventArgs e)
         {
             // GetVersion
-            Program.Connection.Open();
+            // App.exe opens a new Form1 at each CHEQUE click, on the connection an earlier one left open.
+            if (Program.Connection.State != System.Data.ConnectionState.Open) Program.Connection.Open();
             // Program.Connection is opened here and left open for the life of the form.
             // GetCheuqeCount, GetStyle, GetStyleNumber and PrintCheque all run on it without
             // opening it.

@@ -297,6 +297,8 @@ Partial Public Class billets
         'DsSearchBillet, DsBillets, DsBillets2
         'cnnSQL: the production report's server; a print run waits at most 3 seconds for it
         Me.cnnSQL.ConnectionString = "workstation id=PORTABLE;packet size=4096;user id=reportuser;data source=""sqlserver.example"";persist security info=True;initial catalog=reportsdb;password=<password>;connect timeout=3"
+        'OpenFileDialog1: the logo is loaded as a Bitmap (refreshLogo)
+        Me.OpenFileDialog1.Filter = "Images|*.bmp;*.gif;*.jpg;*.jpeg;*.png;*.tif;*.tiff"
         'PrintDocument1
         Me.PrintDocument1.DocumentName = "Tickets"
         'listeBillets: choosing a name loads its record (listeBillets_SelectedIndexChanged)
@@ -319,8 +321,9 @@ Partial Public Class billets
         Me.Label2.Bounds = New Rectangle(312, 14, 48, 20)
         Me.Label2.Name = "Label2"
         Me.Label2.Text = "Name:"
-        'nomBillet
-        Me.nomBillet.DataBindings.Add(New Binding("Text", Me.DsBillets, "Billets.nomBillet", True, DataSourceUpdateMode.OnPropertyChanged))
+        'nomBillet. Every field is bound through DataBindings.Add: Mono's Binding constructor drops
+        'formattingEnabled, and without it a number box emptied while typing throws for its Int32 column.
+        Me.nomBillet.DataBindings.Add("Text", Me.DsBillets, "Billets.nomBillet", True, DataSourceUpdateMode.OnPropertyChanged)
         Me.nomBillet.Bounds = New Rectangle(362, 11, 220, 20)
         Me.nomBillet.Name = "nomBillet"
         'btnAdd
@@ -373,26 +376,26 @@ Partial Public Class billets
         Me.Label6.Name = "Label6"
         Me.Label6.Text = "No. 1"
         'no1Haut
-        Me.no1Haut.DataBindings.Add(New Binding("Text", Me.DsBillets, "Billets.no1Haut", True, DataSourceUpdateMode.OnPropertyChanged))
+        Me.no1Haut.DataBindings.Add("Text", Me.DsBillets, "Billets.no1Haut", True, DataSourceUpdateMode.OnPropertyChanged)
         Me.no1Haut.Bounds = New Rectangle(70, 40, 50, 20)
         Me.no1Haut.Name = "no1Haut"
         'no1Gauche
-        Me.no1Gauche.DataBindings.Add(New Binding("Text", Me.DsBillets, "Billets.no1Gauche", True, DataSourceUpdateMode.OnPropertyChanged))
+        Me.no1Gauche.DataBindings.Add("Text", Me.DsBillets, "Billets.no1Gauche", True, DataSourceUpdateMode.OnPropertyChanged)
         Me.no1Gauche.Bounds = New Rectangle(130, 40, 50, 20)
         Me.no1Gauche.Name = "no1Gauche"
         'no1FontName
         Me.no1FontName.Multiline = False
-        Me.no1FontName.DataBindings.Add(New Binding("Text", Me.DsBillets, "Billets.no1FontName", True, DataSourceUpdateMode.OnPropertyChanged))
+        Me.no1FontName.DataBindings.Add("Text", Me.DsBillets, "Billets.no1FontName", True, DataSourceUpdateMode.OnPropertyChanged)
         Me.no1FontName.Bounds = New Rectangle(190, 40, 150, 20)
         Me.no1FontName.Name = "no1FontName"
         'no1FontSize
         Me.no1FontSize.Multiline = False
-        Me.no1FontSize.DataBindings.Add(New Binding("Text", Me.DsBillets, "Billets.no1FontSize", True, DataSourceUpdateMode.OnPropertyChanged))
+        Me.no1FontSize.DataBindings.Add("Text", Me.DsBillets, "Billets.no1FontSize", True, DataSourceUpdateMode.OnPropertyChanged)
         Me.no1FontSize.Bounds = New Rectangle(345, 40, 45, 20)
         Me.no1FontSize.Name = "no1FontSize"
         'no1FontStyle
         Me.no1FontStyle.Multiline = False
-        Me.no1FontStyle.DataBindings.Add(New Binding("Text", Me.DsBillets, "Billets.no1FontStyle", True, DataSourceUpdateMode.OnPropertyChanged))
+        Me.no1FontStyle.DataBindings.Add("Text", Me.DsBillets, "Billets.no1FontStyle", True, DataSourceUpdateMode.OnPropertyChanged)
         Me.no1FontStyle.Bounds = New Rectangle(395, 40, 45, 20)
         Me.no1FontStyle.Name = "no1FontStyle"
         'btnFontNo1
@@ -400,14 +403,14 @@ Partial Public Class billets
         Me.btnFontNo1.Name = "btnFontNo1"
         Me.btnFontNo1.Text = "123"
         'no1Coul
-        Me.no1Coul.DataBindings.Add(New Binding("Text", Me.DsBillets, "Billets.no1Coul", True, DataSourceUpdateMode.OnPropertyChanged))
+        Me.no1Coul.DataBindings.Add("Text", Me.DsBillets, "Billets.no1Coul", True, DataSourceUpdateMode.OnPropertyChanged)
         Me.no1Coul.Bounds = New Rectangle(580, 40, 175, 20)
         Me.no1Coul.Name = "no1Coul"
         'btnCoulNo1
         Me.btnCoulNo1.Bounds = New Rectangle(760, 38, 36, 24)
         Me.btnCoulNo1.Name = "btnCoulNo1"
         'rot1
-        Me.rot1.DataBindings.Add(New Binding("Text", Me.DsBillets, "Billets.rot1", True, DataSourceUpdateMode.OnPropertyChanged))
+        Me.rot1.DataBindings.Add("Text", Me.DsBillets, "Billets.rot1", True, DataSourceUpdateMode.OnPropertyChanged)
         Me.rot1.Bounds = New Rectangle(805, 40, 50, 20)
         Me.rot1.Name = "rot1"
         'Label7
@@ -415,26 +418,26 @@ Partial Public Class billets
         Me.Label7.Name = "Label7"
         Me.Label7.Text = "No. 2"
         'no2Haut
-        Me.no2Haut.DataBindings.Add(New Binding("Text", Me.DsBillets, "Billets.no2Haut", True, DataSourceUpdateMode.OnPropertyChanged))
+        Me.no2Haut.DataBindings.Add("Text", Me.DsBillets, "Billets.no2Haut", True, DataSourceUpdateMode.OnPropertyChanged)
         Me.no2Haut.Bounds = New Rectangle(70, 66, 50, 20)
         Me.no2Haut.Name = "no2Haut"
         'no2Gauche
-        Me.no2Gauche.DataBindings.Add(New Binding("Text", Me.DsBillets, "Billets.no2Gauche", True, DataSourceUpdateMode.OnPropertyChanged))
+        Me.no2Gauche.DataBindings.Add("Text", Me.DsBillets, "Billets.no2Gauche", True, DataSourceUpdateMode.OnPropertyChanged)
         Me.no2Gauche.Bounds = New Rectangle(130, 66, 50, 20)
         Me.no2Gauche.Name = "no2Gauche"
         'no2FontName
         Me.no2FontName.Multiline = False
-        Me.no2FontName.DataBindings.Add(New Binding("Text", Me.DsBillets, "Billets.no2FontName", True, DataSourceUpdateMode.OnPropertyChanged))
+        Me.no2FontName.DataBindings.Add("Text", Me.DsBillets, "Billets.no2FontName", True, DataSourceUpdateMode.OnPropertyChanged)
         Me.no2FontName.Bounds = New Rectangle(190, 66, 150, 20)
         Me.no2FontName.Name = "no2FontName"
         'no2FontSize
         Me.no2FontSize.Multiline = False
-        Me.no2FontSize.DataBindings.Add(New Binding("Text", Me.DsBillets, "Billets.no2FontSize", True, DataSourceUpdateMode.OnPropertyChanged))
+        Me.no2FontSize.DataBindings.Add("Text", Me.DsBillets, "Billets.no2FontSize", True, DataSourceUpdateMode.OnPropertyChanged)
         Me.no2FontSize.Bounds = New Rectangle(345, 66, 45, 20)
         Me.no2FontSize.Name = "no2FontSize"
         'no2FontStyle
         Me.no2FontStyle.Multiline = False
-        Me.no2FontStyle.DataBindings.Add(New Binding("Text", Me.DsBillets, "Billets.no2FontStyle", True, DataSourceUpdateMode.OnPropertyChanged))
+        Me.no2FontStyle.DataBindings.Add("Text", Me.DsBillets, "Billets.no2FontStyle", True, DataSourceUpdateMode.OnPropertyChanged)
         Me.no2FontStyle.Bounds = New Rectangle(395, 66, 45, 20)
         Me.no2FontStyle.Name = "no2FontStyle"
         'btnFontNo2
@@ -442,14 +445,14 @@ Partial Public Class billets
         Me.btnFontNo2.Name = "btnFontNo2"
         Me.btnFontNo2.Text = "123"
         'no2Coul
-        Me.no2Coul.DataBindings.Add(New Binding("Text", Me.DsBillets, "Billets.no2Coul", True, DataSourceUpdateMode.OnPropertyChanged))
+        Me.no2Coul.DataBindings.Add("Text", Me.DsBillets, "Billets.no2Coul", True, DataSourceUpdateMode.OnPropertyChanged)
         Me.no2Coul.Bounds = New Rectangle(580, 66, 175, 20)
         Me.no2Coul.Name = "no2Coul"
         'btnCoulNo2
         Me.btnCoulNo2.Bounds = New Rectangle(760, 64, 36, 24)
         Me.btnCoulNo2.Name = "btnCoulNo2"
         'rot2
-        Me.rot2.DataBindings.Add(New Binding("Text", Me.DsBillets, "Billets.rot2", True, DataSourceUpdateMode.OnPropertyChanged))
+        Me.rot2.DataBindings.Add("Text", Me.DsBillets, "Billets.rot2", True, DataSourceUpdateMode.OnPropertyChanged)
         Me.rot2.Bounds = New Rectangle(805, 66, 50, 20)
         Me.rot2.Name = "rot2"
         'Label8
@@ -457,26 +460,26 @@ Partial Public Class billets
         Me.Label8.Name = "Label8"
         Me.Label8.Text = "No. 3"
         'no3Haut
-        Me.no3Haut.DataBindings.Add(New Binding("Text", Me.DsBillets, "Billets.no3Haut", True, DataSourceUpdateMode.OnPropertyChanged))
+        Me.no3Haut.DataBindings.Add("Text", Me.DsBillets, "Billets.no3Haut", True, DataSourceUpdateMode.OnPropertyChanged)
         Me.no3Haut.Bounds = New Rectangle(70, 92, 50, 20)
         Me.no3Haut.Name = "no3Haut"
         'no3Gauche
-        Me.no3Gauche.DataBindings.Add(New Binding("Text", Me.DsBillets, "Billets.no3Gauche", True, DataSourceUpdateMode.OnPropertyChanged))
+        Me.no3Gauche.DataBindings.Add("Text", Me.DsBillets, "Billets.no3Gauche", True, DataSourceUpdateMode.OnPropertyChanged)
         Me.no3Gauche.Bounds = New Rectangle(130, 92, 50, 20)
         Me.no3Gauche.Name = "no3Gauche"
         'no3FontName
         Me.no3FontName.Multiline = False
-        Me.no3FontName.DataBindings.Add(New Binding("Text", Me.DsBillets, "Billets.no3FontName", True, DataSourceUpdateMode.OnPropertyChanged))
+        Me.no3FontName.DataBindings.Add("Text", Me.DsBillets, "Billets.no3FontName", True, DataSourceUpdateMode.OnPropertyChanged)
         Me.no3FontName.Bounds = New Rectangle(190, 92, 150, 20)
         Me.no3FontName.Name = "no3FontName"
         'no3FontSize
         Me.no3FontSize.Multiline = False
-        Me.no3FontSize.DataBindings.Add(New Binding("Text", Me.DsBillets, "Billets.no3FontSize", True, DataSourceUpdateMode.OnPropertyChanged))
+        Me.no3FontSize.DataBindings.Add("Text", Me.DsBillets, "Billets.no3FontSize", True, DataSourceUpdateMode.OnPropertyChanged)
         Me.no3FontSize.Bounds = New Rectangle(345, 92, 45, 20)
         Me.no3FontSize.Name = "no3FontSize"
         'no3FontStyle
         Me.no3FontStyle.Multiline = False
-        Me.no3FontStyle.DataBindings.Add(New Binding("Text", Me.DsBillets, "Billets.no3FontStyle", True, DataSourceUpdateMode.OnPropertyChanged))
+        Me.no3FontStyle.DataBindings.Add("Text", Me.DsBillets, "Billets.no3FontStyle", True, DataSourceUpdateMode.OnPropertyChanged)
         Me.no3FontStyle.Bounds = New Rectangle(395, 92, 45, 20)
         Me.no3FontStyle.Name = "no3FontStyle"
         'btnFontNo3
@@ -484,14 +487,14 @@ Partial Public Class billets
         Me.btnFontNo3.Name = "btnFontNo3"
         Me.btnFontNo3.Text = "123"
         'no3Coul
-        Me.no3Coul.DataBindings.Add(New Binding("Text", Me.DsBillets, "Billets.no3Coul", True, DataSourceUpdateMode.OnPropertyChanged))
+        Me.no3Coul.DataBindings.Add("Text", Me.DsBillets, "Billets.no3Coul", True, DataSourceUpdateMode.OnPropertyChanged)
         Me.no3Coul.Bounds = New Rectangle(580, 92, 175, 20)
         Me.no3Coul.Name = "no3Coul"
         'btnCoulNo3
         Me.btnCoulNo3.Bounds = New Rectangle(760, 90, 36, 24)
         Me.btnCoulNo3.Name = "btnCoulNo3"
         'rot3
-        Me.rot3.DataBindings.Add(New Binding("Text", Me.DsBillets, "Billets.rot3", True, DataSourceUpdateMode.OnPropertyChanged))
+        Me.rot3.DataBindings.Add("Text", Me.DsBillets, "Billets.rot3", True, DataSourceUpdateMode.OnPropertyChanged)
         Me.rot3.Bounds = New Rectangle(805, 92, 50, 20)
         Me.rot3.Name = "rot3"
         'Label9
@@ -499,26 +502,26 @@ Partial Public Class billets
         Me.Label9.Name = "Label9"
         Me.Label9.Text = "No. 4"
         'no4Haut
-        Me.no4Haut.DataBindings.Add(New Binding("Text", Me.DsBillets, "Billets.no4Haut", True, DataSourceUpdateMode.OnPropertyChanged))
+        Me.no4Haut.DataBindings.Add("Text", Me.DsBillets, "Billets.no4Haut", True, DataSourceUpdateMode.OnPropertyChanged)
         Me.no4Haut.Bounds = New Rectangle(70, 118, 50, 20)
         Me.no4Haut.Name = "no4Haut"
         'no4Gauche
-        Me.no4Gauche.DataBindings.Add(New Binding("Text", Me.DsBillets, "Billets.no4Gauche", True, DataSourceUpdateMode.OnPropertyChanged))
+        Me.no4Gauche.DataBindings.Add("Text", Me.DsBillets, "Billets.no4Gauche", True, DataSourceUpdateMode.OnPropertyChanged)
         Me.no4Gauche.Bounds = New Rectangle(130, 118, 50, 20)
         Me.no4Gauche.Name = "no4Gauche"
         'no4FontName
         Me.no4FontName.Multiline = False
-        Me.no4FontName.DataBindings.Add(New Binding("Text", Me.DsBillets, "Billets.no4FontName", True, DataSourceUpdateMode.OnPropertyChanged))
+        Me.no4FontName.DataBindings.Add("Text", Me.DsBillets, "Billets.no4FontName", True, DataSourceUpdateMode.OnPropertyChanged)
         Me.no4FontName.Bounds = New Rectangle(190, 118, 150, 20)
         Me.no4FontName.Name = "no4FontName"
         'no4FontSize
         Me.no4FontSize.Multiline = False
-        Me.no4FontSize.DataBindings.Add(New Binding("Text", Me.DsBillets, "Billets.no4FontSize", True, DataSourceUpdateMode.OnPropertyChanged))
+        Me.no4FontSize.DataBindings.Add("Text", Me.DsBillets, "Billets.no4FontSize", True, DataSourceUpdateMode.OnPropertyChanged)
         Me.no4FontSize.Bounds = New Rectangle(345, 118, 45, 20)
         Me.no4FontSize.Name = "no4FontSize"
         'no4FontStyle
         Me.no4FontStyle.Multiline = False
-        Me.no4FontStyle.DataBindings.Add(New Binding("Text", Me.DsBillets, "Billets.no4FontStyle", True, DataSourceUpdateMode.OnPropertyChanged))
+        Me.no4FontStyle.DataBindings.Add("Text", Me.DsBillets, "Billets.no4FontStyle", True, DataSourceUpdateMode.OnPropertyChanged)
         Me.no4FontStyle.Bounds = New Rectangle(395, 118, 45, 20)
         Me.no4FontStyle.Name = "no4FontStyle"
         'btnFontNo4
@@ -526,14 +529,14 @@ Partial Public Class billets
         Me.btnFontNo4.Name = "btnFontNo4"
         Me.btnFontNo4.Text = "123"
         'no4Coul
-        Me.no4Coul.DataBindings.Add(New Binding("Text", Me.DsBillets, "Billets.no4Coul", True, DataSourceUpdateMode.OnPropertyChanged))
+        Me.no4Coul.DataBindings.Add("Text", Me.DsBillets, "Billets.no4Coul", True, DataSourceUpdateMode.OnPropertyChanged)
         Me.no4Coul.Bounds = New Rectangle(580, 118, 175, 20)
         Me.no4Coul.Name = "no4Coul"
         'btnCoulNo4
         Me.btnCoulNo4.Bounds = New Rectangle(760, 116, 36, 24)
         Me.btnCoulNo4.Name = "btnCoulNo4"
         'rot4
-        Me.rot4.DataBindings.Add(New Binding("Text", Me.DsBillets, "Billets.rot4", True, DataSourceUpdateMode.OnPropertyChanged))
+        Me.rot4.DataBindings.Add("Text", Me.DsBillets, "Billets.rot4", True, DataSourceUpdateMode.OnPropertyChanged)
         Me.rot4.Bounds = New Rectangle(805, 118, 50, 20)
         Me.rot4.Name = "rot4"
         'GroupBox2
@@ -546,7 +549,7 @@ Partial Public Class billets
         Me.Label10.Name = "Label10"
         Me.Label10.Text = "Top"
         'textBoxHaut
-        Me.textBoxHaut.DataBindings.Add(New Binding("Text", Me.DsBillets, "Billets.textBoxHaut", True, DataSourceUpdateMode.OnPropertyChanged))
+        Me.textBoxHaut.DataBindings.Add("Text", Me.DsBillets, "Billets.textBoxHaut", True, DataSourceUpdateMode.OnPropertyChanged)
         Me.textBoxHaut.Bounds = New Rectangle(58, 20, 50, 20)
         Me.textBoxHaut.Name = "textBoxHaut"
         'Label11
@@ -554,7 +557,7 @@ Partial Public Class billets
         Me.Label11.Name = "Label11"
         Me.Label11.Text = "Left"
         'textBoxGauche
-        Me.textBoxGauche.DataBindings.Add(New Binding("Text", Me.DsBillets, "Billets.textBoxGauche", True, DataSourceUpdateMode.OnPropertyChanged))
+        Me.textBoxGauche.DataBindings.Add("Text", Me.DsBillets, "Billets.textBoxGauche", True, DataSourceUpdateMode.OnPropertyChanged)
         Me.textBoxGauche.Bounds = New Rectangle(168, 20, 50, 20)
         Me.textBoxGauche.Name = "textBoxGauche"
         'Label12
@@ -562,7 +565,7 @@ Partial Public Class billets
         Me.Label12.Name = "Label12"
         Me.Label12.Text = "Rotation"
         'rotTxt
-        Me.rotTxt.DataBindings.Add(New Binding("Text", Me.DsBillets, "Billets.rotTxt", True, DataSourceUpdateMode.OnPropertyChanged))
+        Me.rotTxt.DataBindings.Add("Text", Me.DsBillets, "Billets.rotTxt", True, DataSourceUpdateMode.OnPropertyChanged)
         Me.rotTxt.Bounds = New Rectangle(290, 20, 50, 20)
         Me.rotTxt.Name = "rotTxt"
         'btnFontTextBox
@@ -571,21 +574,21 @@ Partial Public Class billets
         Me.btnFontTextBox.Text = "Font..."
         'textBoxFontName
         Me.textBoxFontName.Multiline = False
-        Me.textBoxFontName.DataBindings.Add(New Binding("Text", Me.DsBillets, "Billets.textBoxFontName", True, DataSourceUpdateMode.OnPropertyChanged))
+        Me.textBoxFontName.DataBindings.Add("Text", Me.DsBillets, "Billets.textBoxFontName", True, DataSourceUpdateMode.OnPropertyChanged)
         Me.textBoxFontName.Bounds = New Rectangle(8, 50, 200, 20)
         Me.textBoxFontName.Name = "textBoxFontName"
         'textBoxFontSize
         Me.textBoxFontSize.Multiline = False
-        Me.textBoxFontSize.DataBindings.Add(New Binding("Text", Me.DsBillets, "Billets.textBoxFontSize", True, DataSourceUpdateMode.OnPropertyChanged))
+        Me.textBoxFontSize.DataBindings.Add("Text", Me.DsBillets, "Billets.textBoxFontSize", True, DataSourceUpdateMode.OnPropertyChanged)
         Me.textBoxFontSize.Bounds = New Rectangle(214, 50, 45, 20)
         Me.textBoxFontSize.Name = "textBoxFontSize"
         'textBoxFontStyle
         Me.textBoxFontStyle.Multiline = False
-        Me.textBoxFontStyle.DataBindings.Add(New Binding("Text", Me.DsBillets, "Billets.textBoxFontStyle", True, DataSourceUpdateMode.OnPropertyChanged))
+        Me.textBoxFontStyle.DataBindings.Add("Text", Me.DsBillets, "Billets.textBoxFontStyle", True, DataSourceUpdateMode.OnPropertyChanged)
         Me.textBoxFontStyle.Bounds = New Rectangle(265, 50, 45, 20)
         Me.textBoxFontStyle.Name = "textBoxFontStyle"
         'Rtf1
-        Me.Rtf1.DataBindings.Add(New Binding("Text", Me.DsBillets, "Billets.texte", True, DataSourceUpdateMode.OnPropertyChanged))
+        Me.Rtf1.DataBindings.Add("Text", Me.DsBillets, "Billets.texte", True, DataSourceUpdateMode.OnPropertyChanged)
         Me.Rtf1.Bounds = New Rectangle(8, 80, 472, 160)
         Me.Rtf1.Name = "Rtf1"
         'GroupBox3
@@ -598,7 +601,7 @@ Partial Public Class billets
         Me.Label125.Name = "Label125"
         Me.Label125.Text = "Top"
         'hautImage
-        Me.hautImage.DataBindings.Add(New Binding("Text", Me.DsBillets, "Billets.hautImage", True, DataSourceUpdateMode.OnPropertyChanged))
+        Me.hautImage.DataBindings.Add("Text", Me.DsBillets, "Billets.hautImage", True, DataSourceUpdateMode.OnPropertyChanged)
         Me.hautImage.Bounds = New Rectangle(58, 20, 50, 20)
         Me.hautImage.Name = "hautImage"
         'Label127
@@ -606,7 +609,7 @@ Partial Public Class billets
         Me.Label127.Name = "Label127"
         Me.Label127.Text = "Left"
         'gaucheImage
-        Me.gaucheImage.DataBindings.Add(New Binding("Text", Me.DsBillets, "Billets.gaucheImage", True, DataSourceUpdateMode.OnPropertyChanged))
+        Me.gaucheImage.DataBindings.Add("Text", Me.DsBillets, "Billets.gaucheImage", True, DataSourceUpdateMode.OnPropertyChanged)
         Me.gaucheImage.Bounds = New Rectangle(168, 20, 50, 20)
         Me.gaucheImage.Name = "gaucheImage"
         'Label13
@@ -614,11 +617,11 @@ Partial Public Class billets
         Me.Label13.Name = "Label13"
         Me.Label13.Text = "Width"
         'largeurImage
-        Me.largeurImage.DataBindings.Add(New Binding("Text", Me.DsBillets, "Billets.largeurImage", True, DataSourceUpdateMode.OnPropertyChanged))
+        Me.largeurImage.DataBindings.Add("Text", Me.DsBillets, "Billets.largeurImage", True, DataSourceUpdateMode.OnPropertyChanged)
         Me.largeurImage.Bounds = New Rectangle(280, 20, 50, 20)
         Me.largeurImage.Name = "largeurImage"
         'adresseImage
-        Me.adresseImage.DataBindings.Add(New Binding("Text", Me.DsBillets, "Billets.adresseImage", True, DataSourceUpdateMode.OnPropertyChanged))
+        Me.adresseImage.DataBindings.Add("Text", Me.DsBillets, "Billets.adresseImage", True, DataSourceUpdateMode.OnPropertyChanged)
         Me.adresseImage.Bounds = New Rectangle(8, 50, 370, 20)
         Me.adresseImage.Name = "adresseImage"
         'btnImage
@@ -640,7 +643,7 @@ Partial Public Class billets
         Me.Label14.Name = "Label14"
         Me.Label14.Text = "Across"
         'nbLarge
-        Me.nbLarge.DataBindings.Add(New Binding("Text", Me.DsBillets, "Billets.nbLarge", True, DataSourceUpdateMode.OnPropertyChanged))
+        Me.nbLarge.DataBindings.Add("Text", Me.DsBillets, "Billets.nbLarge", True, DataSourceUpdateMode.OnPropertyChanged)
         Me.nbLarge.Bounds = New Rectangle(80, 20, 50, 20)
         Me.nbLarge.Name = "nbLarge"
         'Label15
@@ -648,7 +651,7 @@ Partial Public Class billets
         Me.Label15.Name = "Label15"
         Me.Label15.Text = "Down"
         'nbHaut
-        Me.nbHaut.DataBindings.Add(New Binding("Text", Me.DsBillets, "Billets.nbHaut", True, DataSourceUpdateMode.OnPropertyChanged))
+        Me.nbHaut.DataBindings.Add("Text", Me.DsBillets, "Billets.nbHaut", True, DataSourceUpdateMode.OnPropertyChanged)
         Me.nbHaut.Bounds = New Rectangle(200, 20, 50, 20)
         Me.nbHaut.Name = "nbHaut"
         'Label16
@@ -656,7 +659,7 @@ Partial Public Class billets
         Me.Label16.Name = "Label16"
         Me.Label16.Text = "Tickets"
         'nbBillets
-        Me.nbBillets.DataBindings.Add(New Binding("Text", Me.DsBillets, "Billets.nbBillets", True, DataSourceUpdateMode.OnPropertyChanged))
+        Me.nbBillets.DataBindings.Add("Text", Me.DsBillets, "Billets.nbBillets", True, DataSourceUpdateMode.OnPropertyChanged)
         Me.nbBillets.Bounds = New Rectangle(330, 20, 70, 20)
         Me.nbBillets.Name = "nbBillets"
         'Label17
@@ -664,7 +667,7 @@ Partial Public Class billets
         Me.Label17.Name = "Label17"
         Me.Label17.Text = "Start number"
         'noDepart
-        Me.noDepart.DataBindings.Add(New Binding("Text", Me.DsBillets, "Billets.noDepart", True, DataSourceUpdateMode.OnPropertyChanged))
+        Me.noDepart.DataBindings.Add("Text", Me.DsBillets, "Billets.noDepart", True, DataSourceUpdateMode.OnPropertyChanged)
         Me.noDepart.Bounds = New Rectangle(100, 50, 70, 20)
         Me.noDepart.Name = "noDepart"
         'Label18
@@ -672,7 +675,7 @@ Partial Public Class billets
         Me.Label18.Name = "Label18"
         Me.Label18.Text = "Digits"
         'nbChiffre
-        Me.nbChiffre.DataBindings.Add(New Binding("Text", Me.DsBillets, "Billets.nbChiffre", True, DataSourceUpdateMode.OnPropertyChanged))
+        Me.nbChiffre.DataBindings.Add("Text", Me.DsBillets, "Billets.nbChiffre", True, DataSourceUpdateMode.OnPropertyChanged)
         Me.nbChiffre.Bounds = New Rectangle(240, 50, 50, 20)
         Me.nbChiffre.Name = "nbChiffre"
         'Label48
@@ -680,7 +683,7 @@ Partial Public Class billets
         Me.Label48.Name = "Label48"
         Me.Label48.Text = "Copies"
         'nbCopy
-        Me.nbCopy.DataBindings.Add(New Binding("Text", Me.DsBillets, "Billets.nbCopy", True, DataSourceUpdateMode.OnPropertyChanged))
+        Me.nbCopy.DataBindings.Add("Text", Me.DsBillets, "Billets.nbCopy", True, DataSourceUpdateMode.OnPropertyChanged)
         Me.nbCopy.Bounds = New Rectangle(360, 50, 50, 20)
         Me.nbCopy.Name = "nbCopy"
         'Label19
@@ -688,7 +691,7 @@ Partial Public Class billets
         Me.Label19.Name = "Label19"
         Me.Label19.Text = "Prefix"
         'prefixe
-        Me.prefixe.DataBindings.Add(New Binding("Text", Me.DsBillets, "Billets.prefixe", True, DataSourceUpdateMode.OnPropertyChanged))
+        Me.prefixe.DataBindings.Add("Text", Me.DsBillets, "Billets.prefixe", True, DataSourceUpdateMode.OnPropertyChanged)
         Me.prefixe.Bounds = New Rectangle(60, 80, 100, 20)
         Me.prefixe.Name = "prefixe"
         'Label47
@@ -696,11 +699,11 @@ Partial Public Class billets
         Me.Label47.Name = "Label47"
         Me.Label47.Text = "Suffix"
         'suffixe
-        Me.suffixe.DataBindings.Add(New Binding("Text", Me.DsBillets, "Billets.suffixe", True, DataSourceUpdateMode.OnPropertyChanged))
+        Me.suffixe.DataBindings.Add("Text", Me.DsBillets, "Billets.suffixe", True, DataSourceUpdateMode.OnPropertyChanged)
         Me.suffixe.Bounds = New Rectangle(220, 80, 100, 20)
         Me.suffixe.Name = "suffixe"
         'preassemble
-        Me.preassemble.DataBindings.Add(New Binding("Checked", Me.DsBillets, "Billets.preassemble", True, DataSourceUpdateMode.OnPropertyChanged))
+        Me.preassemble.DataBindings.Add("Checked", Me.DsBillets, "Billets.preassemble", True, DataSourceUpdateMode.OnPropertyChanged)
         Me.preassemble.Bounds = New Rectangle(330, 80, 150, 22)
         Me.preassemble.Name = "preassemble"
         Me.preassemble.Text = "Pre-assembled"
@@ -714,16 +717,16 @@ Partial Public Class billets
         Me.Label49.Name = "Label49"
         Me.Label49.Text = "Paper size"
         'typePapier
-        Me.typePapier.DataBindings.Add(New Binding("Text", Me.DsBillets, "Billets.typePapier", True, DataSourceUpdateMode.OnPropertyChanged))
+        Me.typePapier.DataBindings.Add("Text", Me.DsBillets, "Billets.typePapier", True, DataSourceUpdateMode.OnPropertyChanged)
         Me.typePapier.Bounds = New Rectangle(8, 44, 224, 21)
         Me.typePapier.Name = "typePapier"
         'portrait
-        Me.portrait.DataBindings.Add(New Binding("Checked", Me.DsBillets, "Billets.portrait", True, DataSourceUpdateMode.OnPropertyChanged))
+        Me.portrait.DataBindings.Add("Checked", Me.DsBillets, "Billets.portrait", True, DataSourceUpdateMode.OnPropertyChanged)
         Me.portrait.Bounds = New Rectangle(8, 78, 100, 22)
         Me.portrait.Name = "portrait"
         Me.portrait.Text = "Portrait"
         'paysage
-        Me.paysage.DataBindings.Add(New Binding("Checked", Me.DsBillets, "Billets.paysage", True, DataSourceUpdateMode.OnPropertyChanged))
+        Me.paysage.DataBindings.Add("Checked", Me.DsBillets, "Billets.paysage", True, DataSourceUpdateMode.OnPropertyChanged)
         Me.paysage.Bounds = New Rectangle(120, 78, 110, 22)
         Me.paysage.Name = "paysage"
         Me.paysage.Text = "Landscape"
@@ -738,7 +741,7 @@ Partial Public Class billets
         Me.Label50.Text = "Print type"
         'typeImpression
         Me.typeImpression.DropDownStyle = ComboBoxStyle.DropDownList
-        Me.typeImpression.DataBindings.Add(New Binding("Text", Me.DsBillets, "Billets.typeImpression", True, DataSourceUpdateMode.OnPropertyChanged))
+        Me.typeImpression.DataBindings.Add("Text", Me.DsBillets, "Billets.typeImpression", True, DataSourceUpdateMode.OnPropertyChanged)
         Me.typeImpression.Bounds = New Rectangle(8, 44, 226, 21)
         Me.typeImpression.Name = "typeImpression"
         'imprim

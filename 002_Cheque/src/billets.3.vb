@@ -160,7 +160,7 @@ Partial Public Class billets
 
         If FontDialog1.ShowDialog() = DialogResult.OK Then
 
-            Rtf1.Font = FontDialog1.Font
+            Rtf1.Font = New Font(FontDialog1.Font, FontDialog1.Font.Style)
 
             textBoxFontName.Text = FontDialog1.Font.Name
             textBoxFontSize.Text = FontDialog1.Font.Size

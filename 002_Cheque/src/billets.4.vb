@@ -426,7 +426,7 @@ Partial Public Class billets
 
         If FontDialog1.ShowDialog() = DialogResult.OK Then
 
-            btnFontNo1.Font = FontDialog1.Font
+            btnFontNo1.Font = New Font(FontDialog1.Font, FontDialog1.Font.Style)
 
             no1FontName.Text = FontDialog1.Font.Name
             ' The size is kept as text. It is later converted to Integer, which rounds, so 10.5
@@ -463,7 +463,7 @@ Partial Public Class billets
 
         If FontDialog1.ShowDialog() = DialogResult.OK Then
 
-            btnFontNo2.Font = FontDialog1.Font
+            btnFontNo2.Font = New Font(FontDialog1.Font, FontDialog1.Font.Style)
 
             no2FontName.Text = FontDialog1.Font.Name
             no2FontSize.Text = FontDialog1.Font.Size
@@ -475,7 +475,7 @@ Partial Public Class billets
 
         If FontDialog1.ShowDialog() = DialogResult.OK Then
 
-            btnFontNo3.Font = FontDialog1.Font
+            btnFontNo3.Font = New Font(FontDialog1.Font, FontDialog1.Font.Style)
 
             no3FontName.Text = FontDialog1.Font.Name
             no3FontSize.Text = FontDialog1.Font.Size
@@ -488,7 +488,7 @@ Partial Public Class billets
 
         If FontDialog1.ShowDialog() = DialogResult.OK Then
 
-            btnFontNo4.Font = FontDialog1.Font
+            btnFontNo4.Font = New Font(FontDialog1.Font, FontDialog1.Font.Style)
 
             no4FontName.Text = FontDialog1.Font.Name
             no4FontSize.Text = FontDialog1.Font.Size

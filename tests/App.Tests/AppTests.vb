@@ -87,6 +87,25 @@ Public Class AppTests
         End Using
     End Sub
 
+    ' CHEQUE again, with a cheque form open and after one is closed: each new form loads and writes the amount.
+    <Fact> Sub Cheque_NewFormWorksBesideAndAfterAnother()
+        File.Copy(Path.Combine(Dir, "seed", "data"), Path.Combine(Dir, "data"), True)
+        Environment.CurrentDirectory = Dir
+        Using main = StartApp()
+            Dim sp = main.MdiChildren(0)
+            Click(sp, "Button1")
+            Click(sp, "Button1")
+            main.MdiChildren.OfType(Of Form1)().First().Close()
+            Click(sp, "Button1")
+            Dim forms = main.MdiChildren.OfType(Of Form1)().ToList()
+            Assert.Equal(2, forms.Count)
+            For Each f In forms
+                Ctl(f, "TXT_Amount").Text = "12"
+                Assert.StartsWith("دوازده", Ctl(f, "LBL_StringAmount").Text)
+            Next
+        End Using
+    End Sub
+
     ' Job 4: PERSONALIZATION and NUMBERING open the ticket window on the stored layout.
     <Fact> Sub Job4_PersonalizationAndNumberingOpenBilletsOnARecord()
         Using main = StartApp()

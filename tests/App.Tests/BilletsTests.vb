@@ -95,6 +95,17 @@ Public Class BilletsTests
         End Using
     End Sub
 
+    ' A number box emptied while typing takes a new number, which Modify stores.
+    <Fact> Sub NumberBox_EmptiedThenRetyped_IsStoredByModify()
+        Using b = Open()
+            Dim box = AppTests.Ctl(b, "nbBillets")
+            box.Text = ""
+            box.Text = "9"
+            AppTests.Click(b, "btnMod")
+        End Using
+        Assert.Equal(9, CInt(AppTests.Sql(Mdb, "SELECT nbBillets FROM Billets")))
+    End Sub
+
     ' Job 3: the colour, font and image buttons fill the fields and show the choice.
     <Fact> Sub Job3_ColourFontAndImageButtonsFillFieldsAndShowThem()
         ' The image alone in a new folder, and Open pressed after a second: Mono's file dialog can hang
