@@ -4,7 +4,7 @@ set -euo pipefail
 cd "$(dirname "$0")"
 export DEBIAN_FRONTEND=noninteractive MONO_IOMAP=all
 SUDO=""; [ "$(id -u)" = 0 ] || SUDO=sudo
-NEED="mono-complete libgdiplus xvfb libsqlite3-0 sqlite3 cups printer-driver-cups-pdf"
+NEED="mono-complete libgdiplus xvfb libsqlite3-0 sqlite3 cups printer-driver-cups-pdf openssl"
 missing=$(for p in $NEED; do dpkg -s "$p" >/dev/null 2>&1 || echo "$p"; done)
 if [ -n "$missing" ]; then
   $SUDO apt-get update -qq </dev/null

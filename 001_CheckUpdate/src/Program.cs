@@ -19,7 +19,7 @@ namespace CheckUpdate
             int currentDllNumberVersion = 0;
             int programNumberVersion = 0;
             System.Net.WebClient wc = new WebClient();
-            _resualt = wc.DownloadString("http://updates.example/api/ChequeChap/ChequeChap3_CurrentVersion");
+            _resualt = wc.DownloadString("https://updates.example/api/ChequeChap/ChequeChap3_CurrentVersion");
             programNumberVersion = Int32.Parse(_resualt.Replace("\"", "").Split(',')[1]);//"0.0.9,10"        
             Connection.Open();
             var sqLiteCommand = new SQLiteCommand("select * from setting_tb", Connection);
@@ -39,7 +39,7 @@ namespace CheckUpdate
             else
             {
                 WebClient wc_downloadUPdate = new WebClient();
-                wc_downloadUPdate.DownloadFile("http://updates.example/api/ChequeChap/ChequeChap3_GetUpdateFiles?serialNumber=" + softkey, Environment.CurrentDirectory + "\\Updates.zip");
+                wc_downloadUPdate.DownloadFile("https://updates.example/api/ChequeChap/ChequeChap3_GetUpdateFiles?serialNumber=" + softkey, Environment.CurrentDirectory + "\\Updates.zip");
                 while (wc_downloadUPdate.IsBusy) { }
 
                 wc_downloadUPdate_DownloadFileCompleted();

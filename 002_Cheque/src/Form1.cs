@@ -145,23 +145,28 @@ namespace Cheque
                 // The update check runs only when the state matches and a connection is available.
                 if (Program.state == Program.GetHashString(Program.softkey + Program.GetHardDiskSerialNo()) && Program.CheckForInternetConnection())
                 {
-                    WebClient client = new WebClient();
-                    string CurrentVersionString = client.DownloadString("http://softvendor.example/api/ChequeChap/ChequeChap3_CurrentVersion");
-                    // The reply is expected as one quoted "name,number" pair. After the quotes are
-                    // stripped, element 0 is shown to the user and element 1 is compared with
-                    // versionNumber. A reply of "3.1,31" offers 3.1 when the local number is below
-                    // 31. A reply without a comma throws here.
-                    CurrentVersionResult = int.Parse(CurrentVersionString.Replace("\"", "").Split(',')[1]);
-                    if (Program.CurrentVersion < CurrentVersionResult)
+                    try
                     {
-                        // RightAlign lays out the Persian text from the right.
-                        if (MessageBox.Show("کاربر گرامی \n در حال حاضر نسخه ی " + CurrentVersionString.Replace("\"", "").Split(',')[0] + " در دسترس است \n آیا مایل هستید نرم افزار شما به روز شود ؟", "آپدیت جدید", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1, MessageBoxOptions.RightAlign) == DialogResult.Yes)
+                        WebClient client = new WebClient();
+                        string CurrentVersionString = client.DownloadString("https://softvendor.example/api/ChequeChap/ChequeChap3_CurrentVersion");
+                        // The reply is expected as one quoted "name,number" pair. After the quotes are
+                        // stripped, element 0 is shown to the user and element 1 is compared with
+                        // versionNumber. A reply of "3.1,31" offers 3.1 when the local number is below
+                        // 31. A reply without a comma throws here, and the catch below skips the offer.
+                        CurrentVersionResult = int.Parse(CurrentVersionString.Replace("\"", "").Split(',')[1]);
+                        if (Program.CurrentVersion < CurrentVersionResult)
                         {
-                            Process.Start("CheckUpdate.exe");
-                            Application.Exit();
-                        }
+                            // RightAlign lays out the Persian text from the right.
+                            if (MessageBox.Show("کاربر گرامی \n در حال حاضر نسخه ی " + CurrentVersionString.Replace("\"", "").Split(',')[0] + " در دسترس است \n آیا مایل هستید نرم افزار شما به روز شود ؟", "آپدیت جدید", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1, MessageBoxOptions.RightAlign) == DialogResult.Yes)
+                            {
+                                Process.Start("CheckUpdate.exe");
+                                Application.Exit();
+                            }
 
+                        }
                     }
+                    // An unreachable server or an unexpected reply skips the offer, and the form starts.
+                    catch (Exception ex) when (ex is WebException || ex is FormatException || ex is IndexOutOfRangeException) { }
                 }
                 // The activation icon shows only while the state does not match.
                 PIC_Active.Visible = Program.state != Program.GetHashString(Program.softkey + Program.GetHardDiskSerialNo());
@@ -509,9 +514,9 @@ namespace Cheque
 
         private void GetAmountString()
         {
-            // A single character, including the "0" placeholder, leaves the words from the
-            // previous value in place.
-            if (TXT_Amount.TextLength > 1)
+            // The "0" placeholder of an emptied box leaves the words from the previous value in
+            // place; a single digit gets its words.
+            if (TXT_Amount.Text != "0")
             {
                 // AmountStringType comes from the cTemplate column: 0 is rials only, 1 is tomans
                 // only, 2 is rials with the toman equivalent, 3 is tomans with the rial
@@ -527,23 +532,24 @@ namespace Cheque
                     case 1:
                         // Dropping the last character of the formatted text removes the units
                         // digit, which divides by ten and discards the remainder. "12,345" rials
-                        // becomes "12,34", parsed as 1234 tomans. The formatted text always ends
-                        // in a digit, so it is never a separator that gets cut.
-                        LBL_StringAmount.Text = _convert.IntConvertor(ulong.Parse(TXT_Amount.Text.Substring(0, TXT_Amount.TextLength - 1).Replace(",", "")).ToString()) + " تومان";
+                        // becomes "12,34", parsed as 1234 tomans, and a single digit "5" becomes
+                        // "0" tomans. The formatted text always ends in a digit, so it is never a
+                        // separator that gets cut.
+                        LBL_StringAmount.Text = _convert.IntConvertor(ulong.Parse("0" + TXT_Amount.Text.Substring(0, TXT_Amount.TextLength - 1).Replace(",", "")).ToString()) + " تومان";
                         break;
 
                     case 2:
-                        LBL_StringAmount.Text = _convert.IntConvertor(ulong.Parse(TXT_Amount.Text.Replace(",", "")).ToString()) + " ریال معادل " + _convert.IntConvertor(ulong.Parse(TXT_Amount.Text.Substring(0, TXT_Amount.TextLength - 1).Replace(",", "")).ToString()) + " تومان";
+                        LBL_StringAmount.Text = _convert.IntConvertor(ulong.Parse(TXT_Amount.Text.Replace(",", "")).ToString()) + " ریال معادل " + _convert.IntConvertor(ulong.Parse("0" + TXT_Amount.Text.Substring(0, TXT_Amount.TextLength - 1).Replace(",", "")).ToString()) + " تومان";
                         break;
 
                     case 3:
-                        LBL_StringAmount.Text = _convert.IntConvertor(ulong.Parse(TXT_Amount.Text.Substring(0, TXT_Amount.TextLength - 1).Replace(",", "")).ToString()) + " تومان معادل " + _convert.IntConvertor(ulong.Parse(TXT_Amount.Text.Replace(",", "")).ToString()) + " ریال";
+                        LBL_StringAmount.Text = _convert.IntConvertor(ulong.Parse("0" + TXT_Amount.Text.Substring(0, TXT_Amount.TextLength - 1).Replace(",", "")).ToString()) + " تومان معادل " + _convert.IntConvertor(ulong.Parse(TXT_Amount.Text.Replace(",", "")).ToString()) + " ریال";
                         break;
 
                 }
                 // Closes both the words and the units digit with slashes when CH_Slash is checked.
-                // TXT_Amount_TextChanged calls SetNumberAmountFieldStyle after this method, and
-                // that call rewrites la1.
+                // TXT_Amount_TextChanged and PIC_Settings_Click call SetNumberAmountFieldStyle
+                // after this method, and that call rewrites la1.
                 if (CH_Slash.Checked)
                 {
                     LBL_StringAmount.Text += "//";
@@ -737,7 +743,8 @@ namespace Cheque
 
             SettingForm frm = new SettingForm();
             // Settings are reloaded only when the dialog returns OK, in the same order as in
-            // Form1_Load, and the payee is rebuilt for a changed cslash flag.
+            // Form1_Load; the digit labels are redrawn in the new filler, and the payee is rebuilt
+            // for a changed cslash flag.
             if (frm.ShowDialog() == DialogResult.OK)
             {
                 int styleNumber = GetStyleNumber();
@@ -745,6 +752,7 @@ namespace Cheque
                 int styleResult = GetStyle();
                 SetFont(styleResult);
                 GetAmountString();
+                SetNumberAmountFieldStyle();
                 VajhCharSupport();
             }
         }
@@ -795,9 +803,9 @@ namespace Cheque
             SQLiteCommand cmd = new SQLiteCommand("insert into ChequeList (id,regdate,mablagh,sarresid,havale) values (@id,@regdate,@mablagh,@sarresid,@havale)", Program.Connection); ;
             // The id carries the time to the second, so two prints within the same second produce
             // the same id.
-            cmd.Parameters.AddWithValue("id", PersianDateTime.PersianDateTime.Now.ToString("yyyyMMddhhmmss"));
+            cmd.Parameters.AddWithValue("id", PersianDateTime.PersianDateTime.Now.ToString("yyyyMMddHHmmss"));
 
-            cmd.Parameters.AddWithValue("regdate", PersianDateTime.PersianDateTime.Now.ToString("yyyy/MM/dd-hh:mm"));
+            cmd.Parameters.AddWithValue("regdate", PersianDateTime.PersianDateTime.Now.ToString("yyyy/MM/dd-HH:mm"));
             // The amount is stored without separators, for 1,250 as "1250".
             cmd.Parameters.AddWithValue("mablagh", TXT_Amount.Text.Replace(",", ""));
             // Zero-padded yyyy/MM/dd, the form GetCheuqeCount compares as text.

@@ -24,10 +24,10 @@ Partial Public Class billets
         Decal = 0
         AjoutTop = 0
 
-        MyFont1 = New System.Drawing.Font(no1FontName.Text, CType(no1FontSize.Text, Integer), FontStyle.Strikeout, GraphicsUnit.Point)
-        MyFont2 = New System.Drawing.Font(no2FontName.Text, CType(no2FontSize.Text, Integer), FontStyle.Strikeout, GraphicsUnit.Point)
-        MyFont3 = New System.Drawing.Font(no3FontName.Text, CType(no3FontSize.Text, Integer), FontStyle.Strikeout, GraphicsUnit.Point)
-        MyFont4 = New System.Drawing.Font(no4FontName.Text, CType(no4FontSize.Text, Integer), FontStyle.Strikeout, GraphicsUnit.Point)
+        MyFont1 = New System.Drawing.Font(no1FontName.Text, CType(no1FontSize.Text, Integer), CType(no1FontStyle.Text, Integer), GraphicsUnit.Point)
+        MyFont2 = New System.Drawing.Font(no2FontName.Text, CType(no2FontSize.Text, Integer), CType(no2FontStyle.Text, Integer), GraphicsUnit.Point)
+        MyFont3 = New System.Drawing.Font(no3FontName.Text, CType(no3FontSize.Text, Integer), CType(no3FontStyle.Text, Integer), GraphicsUnit.Point)
+        MyFont4 = New System.Drawing.Font(no4FontName.Text, CType(no4FontSize.Text, Integer), CType(no4FontStyle.Text, Integer), GraphicsUnit.Point)
         myFontText = New System.Drawing.Font(textBoxFontName.Text, CType(textBoxFontSize.Text, Integer), CType(textBoxFontStyle.Text, Integer), GraphicsUnit.Point)
 
         verticale.FormatFlags = StringFormatFlags.DirectionVertical

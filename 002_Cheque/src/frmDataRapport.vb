@@ -89,6 +89,11 @@ Public Class frmDataRapport
             Me.Close()
         Catch ex As Exception
             MessageBox.Show("An error as occurred! Action will be canceled." & vbCrLf & ex.Message)
+            Button1.Enabled = True
+        Finally
+            If Not sqlRead Is Nothing Then sqlRead.Close()
+            If Not localRead Is Nothing Then localRead.Close()
+            cnnConfig.Close()
         End Try
     End Sub
     ''' <summary>
@@ -196,7 +201,8 @@ Public Class frmDataRapport
             e.Graphics.DrawString("Page : " & nbPage, fnt2, Brushes.Black, 700, 1050)
 
         Catch ex As Exception
-
+            ' Print hands the error on to Button1_Click, which tells the user.
+            Throw
         End Try
     End Sub
 

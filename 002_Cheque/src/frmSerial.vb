@@ -21,7 +21,7 @@ Public Class frmSerial
 
         ' Both checks apply only while the box is enabled, so with nbSequentiel 0 OK accepts any
         ' text.
-        If IsNumeric(TextBox1.Text) = False And TextBox1.Enabled Then
+        If TextBox1.Text Like "*[!0-9]*" And TextBox1.Enabled Then
             MessageBox.Show("Only numbers are alowed in that field.", "Attention", MessageBoxButtons.OK, MessageBoxIcon.Information)
             ok = False
         End If

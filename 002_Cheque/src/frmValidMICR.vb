@@ -158,8 +158,11 @@ Public Class frmValidMICR
 
                 If x >= 0 Then
                     ' Drops the slash and the two characters after it so the text can equal the
-                    ' expected line.
+                    ' expected line. Setting Text runs this handler again, so etat is held at 0
+                    ' meanwhile, and back at 1 the next character starts a new box.
+                    etat = 0
                     tx.Text = tx.Text.Remove(x, 3)
+                    etat = 1
                 End If
 
                 'Si tout est lu ( le serial)
@@ -170,11 +173,13 @@ Public Class frmValidMICR
                 End If
 
 
-                ' tjrsValid is set by hovering over appMICR and never cleared here. Once set, tx
-                ' is overwritten with the expected line and shown Valid.
+                ' tjrsValid is set while the mouse rests on appMICR and cleared when it leaves.
+                ' While set, tx is overwritten with the expected line and shown Valid.
                 If tjrsValid Then
 
+                    etat = 0
                     tx.Text = appMICR.Text
+                    etat = 1
                     labelValide.Text = "Valid"
                     labelValide.Visible = True
                     labelValide.BackColor = Color.Green
@@ -213,6 +218,10 @@ Public Class frmValidMICR
 
     Private Sub appMICR_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles appMICR.MouseHover
         tjrsValid = True
+    End Sub
+
+    Private Sub appMICR_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles appMICR.MouseLeave
+        tjrsValid = False
     End Sub
 End Class
 End Namespace

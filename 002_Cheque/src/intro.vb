@@ -74,8 +74,11 @@ Public Class intro
         ' Today carries a midnight time, so only the day is stored.
         com.Parameters(0).Value = Today
         Db.Open()
-        com.ExecuteNonQuery()
-        Db.Close()
+        Try
+            com.ExecuteNonQuery()
+        Finally
+            Db.Close()
+        End Try
 
     End Sub
 

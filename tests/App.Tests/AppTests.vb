@@ -186,6 +186,39 @@ Public Class AppTests
         Assert.Equal(2, r.Item2)
     End Sub
 
+    ' A row the page cannot draw stops the print, and the user is told so instead of getting a cut report.
+    <Fact> Sub Report_RowItCannotDrawIsReported()
+        Printed(1, 10, Nothing, "Check")
+        Dim f As New frmDataRapport
+        f.Show()
+        CType(Fld(f, "_prodRapport"), PrintDocument).PrintController = New PreviewPrintController
+        Assert.StartsWith("An error as occurred!", Assert.Single(Answering(Sub() Click(f, "Button1"))))
+    End Sub
+
+    ''' <summary>Feeds a cheque's line, its end slash and two more characters to frmValidMICR as the reader does; returns the verdict.</summary>
+    Shared Function Read(f As frmValidMICR, line As String) As String
+        For Each ch In line & "/00"
+            CType(Ctl(f, "tx"), RichTextBox).AppendText(ch)
+        Next
+        Return Ctl(f, "labelValide").Text
+    End Function
+
+    ' frmValidMICR: each cheque read is compared with the expected line holding the serial; a mouse that
+    ' rested on the expected line and left it does not make the next cheque valid.
+    <Fact> Sub Micr_EachChequeReadIsComparedWithTheExpectedLine()
+        Form1.MicrApp = "A123AC000000C"
+        Form1.nbSequentiel = 6
+        Form1.serial = "42"
+        Using f As New frmValidMICR
+            f.Show()
+            Assert.Equal("Valid", Read(f, "A123AC000042C"))
+            For Each handler In {"OnMouseHover", "OnMouseLeave"}
+                GetType(Control).GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.appMICR, {EventArgs.Empty})
+            Next
+            Assert.Equal("Invalid", Read(f, "A123AC000043C"))
+        End Using
+    End Sub
+
     <Fact> Sub Login_WrongPasswordRefusedAndEmptied_RightOneAccepted()
         Using f As New frmLoggin
             f.Show()

@@ -44,6 +44,14 @@ Public Class BilletsTests
         Return Enumerable.Range(1, Directory.GetFiles(pages).Length).Select(Function(i) Text.RegularExpressions.Regex.Matches(File.ReadAllText(Path.Combine(pages, i & ".txt")), pattern).Cast(Of Text.RegularExpressions.Match)().Select(Function(m) m.Value).ToArray()).ToList()
     End Function
 
+    ''' <summary>Clicks PRINT into a preview; returns the first page.</summary>
+    Shared Function Preview(b As billets) As Bitmap
+        Dim controller As New PreviewPrintController
+        CType(Fld(b, "_PrintDocument1"), PrintDocument).PrintController = controller
+        AppTests.Click(b, "imprim")
+        Return CType(controller.GetPreviewPageInfo()(0).Image, Bitmap)
+    End Function
+
     Shared Function Numbers(first As Integer, last As Integer, Optional [step] As Integer = 1) As String()
         Dim list As New List(Of String)
         For n = first To last Step [step]
@@ -192,11 +200,23 @@ Public Class BilletsTests
             Layout(b, 1, 1, 1, "Normal")
             CType(Fld(b, "_ColorDialog1"), ColorDialog).Color = blue
             Answering(Sub() AppTests.Click(b, "btnCoulNo1"), Sub(f) Press(f, "OK"))
-            Dim preview As New PreviewPrintController
-            CType(Fld(b, "_PrintDocument1"), PrintDocument).PrintController = preview
-            AppTests.Click(b, "imprim")
-            Dim page = CType(preview.GetPreviewPageInfo()(0).Image, Bitmap)
+            Dim page = Preview(b)
             Assert.Contains(Enumerable.Range(0, page.Width * page.Height \ 4).Select(Function(i) page.GetPixel(i Mod page.Width, i \ page.Width)), Function(c) c.ToArgb() = blue.ToArgb())
+        End Using
+    End Sub
+
+    ' The Style box of a number is the font style it is printed in: Regular and Strikeout differ.
+    <Fact> Sub Style_WrittenInTheBoxIsPrinted()
+        Using b = Open()
+            Layout(b, 1, 1, 1, "Normal")
+            Dim pages = {"0", "8"}.Select(Function(style)
+                                              AppTests.Ctl(b, "no1FontStyle").Text = style
+                                              Using png As New MemoryStream
+                                                  Preview(b).Save(png, Imaging.ImageFormat.Png)
+                                                  Return png.ToArray()
+                                              End Using
+                                          End Function).ToArray()
+            Assert.NotEqual(pages(0), pages(1))
         End Using
     End Sub
 

@@ -4,8 +4,10 @@ using System.Collections.Generic;
 using System.Data.SQLite;
 using System.IO;
 using System.Net;
+using System.Net.Security;
 using System.Net.Sockets;
 using System.Reflection;
+using System.Security.Cryptography.X509Certificates;
 using System.Text;
 using System.Threading;
 using CheckUpdate;
@@ -16,7 +18,8 @@ using Xunit;
 namespace Cheque.Tests
 {
     // CheckUpdate's Main runs in a temporary working folder holding a fresh `data` and a tiny Cheque.exe that
-    // writes the file "started"; the update server is a small HTTP answer on 127.0.0.1 reached through http_proxy.
+    // writes the file "started"; the update server is a small HTTPS answer on 127.0.0.1 reached through http_proxy
+    // (CONNECT), with a certificate made by openssl that this process alone trusts.
     [Collection("Working directory")]
     public class CheckUpdateTests : IDisposable
     {
@@ -27,6 +30,7 @@ namespace Cheque.Tests
         private static readonly List<string> Asked = new List<string>();
         private static string _pair;
         private static byte[] _zip;
+        private static X509Certificate2 _cert;
         private string _dir;
 
         static CheckUpdateTests()
@@ -41,6 +45,13 @@ namespace Cheque.Tests
                 zip.Save(ms);
                 _zip = ms.ToArray();
             }
+            string pem = Path.Combine(Path.GetDirectoryName(TinyCheque), "server"), pfx = pem + ".pfx";
+            foreach (var args in new[] { "req -x509 -newkey rsa:2048 -nodes -days 2 -subj /CN=updates.example -addext subjectAltName=DNS:updates.example -keyout " + pem + ".key -out " + pem + ".crt",
+                "pkcs12 -export -in " + pem + ".crt -inkey " + pem + ".key -out " + pfx + " -passout pass: -certpbe PBE-SHA1-3DES -keypbe PBE-SHA1-3DES -macalg sha1" })
+                using (var openssl = System.Diagnostics.Process.Start(new System.Diagnostics.ProcessStartInfo("openssl", args) { UseShellExecute = false, RedirectStandardError = true }))
+                    openssl.WaitForExit();
+            _cert = new X509Certificate2(pfx, "");
+            ServicePointManager.ServerCertificateValidationCallback = (sender, cert, chain, errors) => cert.GetCertHashString() == _cert.GetCertHashString();
             Server.Start();
             // Mono reads http_proxy once, at the first web request of the process.
             Environment.SetEnvironmentVariable("http_proxy", "http://127.0.0.1:" + ((IPEndPoint)Server.LocalEndpoint).Port);
@@ -52,10 +63,20 @@ namespace Cheque.Tests
             while (true)
                 using (var client = Server.AcceptTcpClient())
                 {
-                    var stream = client.GetStream();
+                    Stream stream = client.GetStream();
                     var reader = new StreamReader(stream);
                     string line = reader.ReadLine();
                     while (!string.IsNullOrEmpty(reader.ReadLine())) { }
+                    if (line.StartsWith("CONNECT "))
+                    {
+                        stream.Write(Encoding.ASCII.GetBytes("HTTP/1.0 200 OK\r\n\r\n"), 0, 19);
+                        var tls = new SslStream(stream);
+                        tls.AuthenticateAsServer(_cert);
+                        stream = tls;
+                        reader = new StreamReader(stream);
+                        line = line.Split(' ')[1] + " " + reader.ReadLine();
+                        while (!string.IsNullOrEmpty(reader.ReadLine())) { }
+                    }
                     lock (Asked) Asked.Add(line);
                     byte[] body = line.Contains("GetUpdateFiles") ? _zip : Encoding.ASCII.GetBytes(_pair);
                     byte[] head = Encoding.ASCII.GetBytes("HTTP/1.0 200 OK\r\nConnection: close\r\nContent-Length: " + body.Length + "\r\n\r\n");
@@ -108,7 +129,7 @@ namespace Cheque.Tests
             string dir = RunMain("3.0,30", out string version);
             Assert.Equal("3.0,30", version);
             Assert.Equal("old", File.ReadAllText(Path.Combine(dir, "readme.txt")));
-            Assert.StartsWith("GET http://updates.example/api/ChequeChap/ChequeChap3_CurrentVersion ", Assert.Single(Asked));
+            Assert.StartsWith("updates.example:443 GET /api/ChequeChap/ChequeChap3_CurrentVersion ", Assert.Single(Asked));
         }
 
         [Fact]
@@ -118,7 +139,7 @@ namespace Cheque.Tests
             Assert.Equal("3.1,31", version);
             Assert.Equal("release 3.1", File.ReadAllText(Path.Combine(dir, "readme.txt")));
             Assert.False(File.Exists(Path.Combine(dir, "Updates.zip")));
-            Assert.StartsWith("GET http://updates.example/api/ChequeChap/ChequeChap3_GetUpdateFiles?serialNumber= ", Asked[1]);
+            Assert.StartsWith("updates.example:443 GET /api/ChequeChap/ChequeChap3_GetUpdateFiles?serialNumber= ", Asked[1]);
         }
 
         // Only the number after the comma counts, and any other number than setting_tb's, lower too, updates.

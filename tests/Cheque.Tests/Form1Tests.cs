@@ -181,6 +181,20 @@ namespace Cheque.Tests
             Assert.Equal(words, Text("LBL_StringAmount"));
         }
 
+        // Cut down to one digit, the amount gets that digit's words; in tomans a single rial digit is none.
+        [Theory]
+        [InlineData(0, "پنج ریال")]
+        [InlineData(1, "صفر تومان")]
+        public void Amount_CutToOneDigit_IsWrittenAnew(int template, string words)
+        {
+            Sql("update setting_tb set cTemplate = @p0", template);
+            Start();
+            Check("CH_Slash", false);
+            Set("TXT_Amount", "50");
+            Set("TXT_Amount", "5");
+            Assert.Equal(words, Text("LBL_StringAmount"));
+        }
+
         [Fact]
         public void SlashOptions_CloseTheWordsAndTheDigits_AndWrapThePayee()
         {
@@ -274,6 +288,7 @@ namespace Cheque.Tests
             Assert.Equal("0", Sql("select cTemplate from setting_tb"));
             Assert.Equal("دوازده هزار و سیصد و چهل و پنج ریال", Text("LBL_StringAmount"));
 
+            Check("CH_Slash", true);
             Modal(() => Click(_form, "PIC_Settings_Click"), f =>
             {
                 Field<ComboBox>(f, "CMB_Template").SelectedIndex = 1;
@@ -285,7 +300,9 @@ namespace Cheque.Tests
                 Click(f, "BTN_Save_Click");
             });
             Assert.Equal("1|True|8|False|-|True", Sql("select cTemplate || '|' || cslash || '|' || cSizeNumber || '|' || cboldNumber || '|' || charSupport || '|' || PrintLatin from setting_tb"));
-            Assert.Equal("یک هزار و دویست و سی و چهار تومان", Text("LBL_StringAmount"));
+            Assert.Equal("یک هزار و دویست و سی و چهار تومان//", Text("LBL_StringAmount"));
+            // The digits are redrawn in the new filler, and the units digit without a slash: printing adds that.
+            Assert.Equal("54321----------", string.Concat(Enumerable.Range(1, 15).Select(i => Text("la" + i))));
             Assert.Equal("//Ali//", Text("LBL_Vajh"));
             Assert.Equal(18f, Field<Label>(_form, "la1").Font.Size);
             Assert.False(Field<Label>(_form, "la1").Font.Bold);
