@@ -295,8 +295,8 @@ Partial Public Class billets
         Me.OleDbCommand2.CommandText = "SELECT MAX(id) FROM Billets"
         Me.OleDbCommand2.Connection = Me.cnnData
         'DsSearchBillet, DsBillets, DsBillets2
-        'cnnSQL: the production report's server; a print run waits at most 3 seconds for it
-        Me.cnnSQL.ConnectionString = "workstation id=PORTABLE;packet size=4096;user id=reportuser;data source=""sqlserver.example"";persist security info=True;initial catalog=reportsdb;password=<password>;connect timeout=3"
+        'cnnSQL: the production report's server, from App.exe.config
+        Me.cnnSQL.ConnectionString = System.Configuration.ConfigurationManager.ConnectionStrings("TicketStats")?.ConnectionString
         'OpenFileDialog1: the logo is loaded as a Bitmap (refreshLogo)
         Me.OpenFileDialog1.Filter = "Images|*.bmp;*.gif;*.jpg;*.jpeg;*.png;*.tif;*.tiff"
         'PrintDocument1

@@ -89,7 +89,7 @@ Partial Class frmDataRapport
         '
         'cnnSQL
         '
-        Me.cnnSQL.ConnectionString = "workstation id=PORTABLE;packet size=4096;user id=reportuser;data source=""sqlserver.example"";persist security info=True;initial catalog=reportsdb;password=<password>"
+        Me.cnnSQL.ConnectionString = System.Configuration.ConfigurationManager.ConnectionStrings("Reports")?.ConnectionString
         '
         'frmDataRapport
         '

@@ -32,7 +32,7 @@ Public Class frmLoggin
         End Get
     End Property
 
-    Private cnnConfig As OleDbConnection = New OleDbConnection("Jet OLEDB:Database Password=" & Chr(34) & "ls*0208" & Chr(34) & ";Data Source=" & Chr(34) & Application.StartupPath & "\config.ls" & Chr(34) & ";Provider=" & Chr(34) & "Microsoft.Jet.OLEDB.4.0" & Chr(34) & ";User ID=admin")
+    Private cnnConfig As OleDbConnection = New OleDbConnection("Jet OLEDB:Database Password=" & Chr(34) & System.Configuration.ConfigurationManager.AppSettings("ConfigPassword") & Chr(34) & ";Data Source=" & Chr(34) & Application.StartupPath & "\config.ls" & Chr(34) & ";Provider=" & Chr(34) & "Microsoft.Jet.OLEDB.4.0" & Chr(34) & ";User ID=admin")
 
     Private Sub frmLoggin_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         cnnConfig.Open()

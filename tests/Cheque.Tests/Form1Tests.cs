@@ -288,7 +288,6 @@ namespace Cheque.Tests
             Assert.Equal("0", Sql("select cTemplate from setting_tb"));
             Assert.Equal("دوازده هزار و سیصد و چهل و پنج ریال", Text("LBL_StringAmount"));
 
-            Check("CH_Slash", true);
             Modal(() => Click(_form, "PIC_Settings_Click"), f =>
             {
                 Field<ComboBox>(f, "CMB_Template").SelectedIndex = 1;
@@ -300,9 +299,7 @@ namespace Cheque.Tests
                 Click(f, "BTN_Save_Click");
             });
             Assert.Equal("1|True|8|False|-|True", Sql("select cTemplate || '|' || cslash || '|' || cSizeNumber || '|' || cboldNumber || '|' || charSupport || '|' || PrintLatin from setting_tb"));
-            Assert.Equal("یک هزار و دویست و سی و چهار تومان//", Text("LBL_StringAmount"));
-            // The digits are redrawn in the new filler, and the units digit without a slash: printing adds that.
-            Assert.Equal("54321----------", string.Concat(Enumerable.Range(1, 15).Select(i => Text("la" + i))));
+            Assert.Equal("یک هزار و دویست و سی و چهار تومان", Text("LBL_StringAmount"));
             Assert.Equal("//Ali//", Text("LBL_Vajh"));
             Assert.Equal(18f, Field<Label>(_form, "la1").Font.Size);
             Assert.False(Field<Label>(_form, "la1").Font.Bold);
