@@ -95,7 +95,7 @@ namespace Cheque.Tests
             using (var c = new SQLiteConnection("data source = " + Path.Combine(dir, "data")))
             {
                 c.Open();
-                new SQLiteCommand(File.ReadAllText(Path.Combine(Here, "../../../../001_CheckUpdate/data.sql")), c).ExecuteNonQuery();
+                new SQLiteCommand(File.ReadAllText(Path.Combine(Here, "../../../../CheckUpdate/data.sql")), c).ExecuteNonQuery();
             }
             _pair = "\"" + pair + "\"";
             lock (Asked) Asked.Clear();

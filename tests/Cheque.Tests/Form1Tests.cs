@@ -13,7 +13,7 @@ using Xunit;
 
 namespace Cheque.Tests
 {
-    // Form1 as Program starts it: a temporary working folder with a fresh `data` (001_CheckUpdate/data.sql) and the
+    // Form1 as Program starts it: a temporary working folder with a fresh `data` (CheckUpdate/data.sql) and the
     // templates, the print counter HallValue set in Mono's registry, the form shown on the X display. The modal windows the
     // code opens are taken from a timer (see Modal); the form's controls and handlers are private, reached by reflection.
     [Collection("Working directory")]
@@ -37,7 +37,7 @@ namespace Cheque.Tests
             foreach (var template in new[] { "cheque.mrt", "Resid.mrt" })
                 File.Copy(Path.Combine(Here, template), Path.Combine(_dir, template));
             Environment.CurrentDirectory = _dir;
-            Sql(File.ReadAllText(Path.Combine(Here, "../../../../001_CheckUpdate/data.sql")));
+            Sql(File.ReadAllText(Path.Combine(Here, "../../../../CheckUpdate/data.sql")));
             Hall(0);
         }
 
