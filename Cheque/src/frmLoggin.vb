@@ -50,7 +50,7 @@ Public Class frmLoggin
         Size = New System.Drawing.Size(300, 135)
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
+    Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
         If pass = password.Text Then
             userType = 1
             Me.Close()

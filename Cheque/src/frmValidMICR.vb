@@ -69,7 +69,7 @@ Public Class frmValidMICR
     Dim tjrsValid As Boolean
     Dim serial As String
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmValidMICR_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         serial = Form1.serial
 
@@ -117,7 +117,7 @@ Public Class frmValidMICR
 
     End Sub
 
-    Private Sub Form1_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Disposed
+    Private Sub frmValidMICR_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Disposed
         t.Close()
     End Sub
 

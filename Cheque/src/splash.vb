@@ -18,7 +18,7 @@ Public Class splash
     End Sub
 
     ' -- effectue les differentes verif pour lacces au prog 
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrTimer.Tick
+    Private Sub tmrTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrTimer.Tick
         ' Value steps by 3 from 0, so with the default Maximum of 100 it runs 0, 3, …, 99. This
         ' test keeps Value + 3 at or below Maximum, so the setter never gets an out-of-range
         ' value.
