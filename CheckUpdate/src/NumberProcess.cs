@@ -25,23 +25,23 @@ namespace CheckUpdate
             return result.ToString();
         }
 
-        public static string StringToDigit(this string source, int minLenght, int maxLenght)
+        public static string StringToDigit(this string source, int minLength, int maxLength)
         {
-            if (minLenght > maxLenght)
+            if (minLength > maxLength)
             {
                 throw new Exception("minlenght can not be greater than max lenght.");
             }
 
             string result = StringToDigit(source);
 
-            if (!(result.Length < maxLenght))
+            if (!(result.Length < maxLength))
             {
-                result = result.Substring(0, maxLenght);
+                result = result.Substring(0, maxLength);
             }
 
-            if (result.Length < minLenght)
+            if (result.Length < minLength)
             {
-                var len = minLenght - result.Length;
+                var len = minLength - result.Length;
                 for (int i = 0; i < len; i++)
                 {
                     result += "0";

@@ -11,7 +11,7 @@ namespace CheckUpdate
     class Program
     {
 
-        private static string _resualt;
+        private static string _result;
         static readonly SQLiteConnection Connection = new SQLiteConnection("data source = data ; version = 3 ;");
         static void Main(string[] args)
         {
@@ -19,8 +19,8 @@ namespace CheckUpdate
             int currentDllNumberVersion = 0;
             int programNumberVersion = 0;
             System.Net.WebClient wc = new WebClient();
-            _resualt = wc.DownloadString("https://updates.example/api/ChequeChap/ChequeChap3_CurrentVersion");
-            programNumberVersion = Int32.Parse(_resualt.Replace("\"", "").Split(',')[1]);//"0.0.9,10"        
+            _result = wc.DownloadString("https://updates.example/api/ChequeChap/ChequeChap3_CurrentVersion");
+            programNumberVersion = Int32.Parse(_result.Replace("\"", "").Split(',')[1]);//"0.0.9,10"        
             Connection.Open();
             var sqLiteCommand = new SQLiteCommand("select * from setting_tb", Connection);
             var sqLiteDataReader = sqLiteCommand.ExecuteReader();
@@ -38,11 +38,11 @@ namespace CheckUpdate
             }
             else
             {
-                WebClient wc_downloadUPdate = new WebClient();
-                wc_downloadUPdate.DownloadFile("https://updates.example/api/ChequeChap/ChequeChap3_GetUpdateFiles?serialNumber=" + softkey, Environment.CurrentDirectory + "\\Updates.zip");
-                while (wc_downloadUPdate.IsBusy) { }
+                WebClient wc_downloadUpdate = new WebClient();
+                wc_downloadUpdate.DownloadFile("https://updates.example/api/ChequeChap/ChequeChap3_GetUpdateFiles?serialNumber=" + softkey, Environment.CurrentDirectory + "\\Updates.zip");
+                while (wc_downloadUpdate.IsBusy) { }
 
-                wc_downloadUPdate_DownloadFileCompleted();
+                wc_downloadUpdate_DownloadFileCompleted();
             }
 
 
@@ -52,7 +52,7 @@ namespace CheckUpdate
 
         private static string state;
         private static string softkey;
-        static void wc_downloadUPdate_DownloadFileCompleted()
+        static void wc_downloadUpdate_DownloadFileCompleted()
         {
             string fileName = Environment.CurrentDirectory + "\\Updates.zip";
 
@@ -73,8 +73,8 @@ namespace CheckUpdate
                                             "update setting_tb set Version = @Version , VersionNumber = @VersionNumber "
                                          , Connection);
             {
-                sqLiteCommand2.Parameters.AddWithValue("Version", _resualt.Replace("\"", "").Split(',')[0]);
-                sqLiteCommand2.Parameters.AddWithValue("VersionNumber", _resualt.Replace("\"", "").Split(',')[1]);
+                sqLiteCommand2.Parameters.AddWithValue("Version", _result.Replace("\"", "").Split(',')[0]);
+                sqLiteCommand2.Parameters.AddWithValue("VersionNumber", _result.Replace("\"", "").Split(',')[1]);
             }
             sqLiteCommand2.ExecuteNonQuery();
             Process.Start("Cheque.exe");

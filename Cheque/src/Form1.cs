@@ -107,7 +107,7 @@ namespace Cheque
             // App.exe opens a new Form1 at each CHEQUE click, on the connection an earlier one left open.
             if (Program.Connection.State != System.Data.ConnectionState.Open) Program.Connection.Open();
             // Program.Connection is opened here and left open for the life of the form.
-            // GetCheuqeCount, GetStyle, GetStyleNumber and PrintCheque all run on it without
+            // GetChequeCount, GetStyle, GetStyleNumber and PrintCheque all run on it without
             // opening it.
             SQLiteCommand cmd_GetVersion = new SQLiteCommand("select * from setting_tb", Program.Connection);
             SQLiteDataReader dr_GetVersion = cmd_GetVersion.ExecuteReader();
@@ -116,7 +116,7 @@ namespace Cheque
                 Program.softkey = dr_GetVersion["serial"].ToString();
                 Program.state = dr_GetVersion["state"].ToString();
                 Program.Version = dr_GetVersion["Version"].ToString();
-                Program.PrintLAtin = bool.Parse(dr_GetVersion["PrintLAtin"].ToString());
+                Program.PrintLatin = bool.Parse(dr_GetVersion["PrintLAtin"].ToString());
                 Program.CurrentVersion = int.Parse(dr_GetVersion["versionNumber"].ToString());
 
             }
@@ -191,11 +191,11 @@ namespace Cheque
 
             // Runs on both branches, after the main form has been set up or after the activation
             // dialog has closed.
-            GetCheuqeCount();
+            GetChequeCount();
 
         }
 
-        private void GetCheuqeCount()
+        private void GetChequeCount()
         {
             // sarresid is compared as text, so BETWEEN orders correctly only for values stored as
             // zero-padded yyyy/MM/dd. Both ends are inclusive, covering today through ten days
@@ -800,7 +800,7 @@ namespace Cheque
             int HallValue = int.Parse(_HallValue.ToString()) + 1;
             Registry.SetValue(keyName, "HallValue", HallValue);
 
-            SQLiteCommand cmd = new SQLiteCommand("insert into ChequeList (id,regdate,mablagh,sarresid,havale) values (@id,@regdate,@mablagh,@sarresid,@havale)", Program.Connection); ;
+            SQLiteCommand cmd = new SQLiteCommand("insert into ChequeList (id,regdate,mablagh,sarresid,havale) values (@id,@regdate,@mablagh,@sarresid,@havale)", Program.Connection);
             // The id carries the time to the second, so two prints within the same second produce
             // the same id.
             cmd.Parameters.AddWithValue("id", PersianDateTime.PersianDateTime.Now.ToString("yyyyMMddHHmmss"));
@@ -808,7 +808,7 @@ namespace Cheque
             cmd.Parameters.AddWithValue("regdate", PersianDateTime.PersianDateTime.Now.ToString("yyyy/MM/dd-HH:mm"));
             // The amount is stored without separators, for 1,250 as "1250".
             cmd.Parameters.AddWithValue("mablagh", TXT_Amount.Text.Replace(",", ""));
-            // Zero-padded yyyy/MM/dd, the form GetCheuqeCount compares as text.
+            // Zero-padded yyyy/MM/dd, the form GetChequeCount compares as text.
             cmd.Parameters.AddWithValue("sarresid", NUD_Year.Value.ToString("0000") + "/" + NUD_Month.Value.ToString("00") + "/" + NUD_Day.Value.ToString("00"));
             cmd.Parameters.AddWithValue("havale", TXT_Vajh.Text);
             cmd.ExecuteNonQuery();
@@ -975,7 +975,7 @@ namespace Cheque
         {
             // Built from the digit labels, so the receipt shows the same zero-padded date as the
             // cheque, for example "1402/03/07".
-            string sarrsed = ld8.Text + ld7.Text + ld6.Text + ld5.Text + "/" + ld4.Text + ld3.Text + "/" + ld2.Text + ld1.Text;
+            string sarresid = ld8.Text + ld7.Text + ld6.Text + ld5.Text + "/" + ld4.Text + ld3.Text + "/" + ld2.Text + ld1.Text;
 
             StiReport report = new StiReport();
             report.Load("Resid.mrt");
@@ -983,7 +983,7 @@ namespace Cheque
             (report.GetComponentByName("Text5") as StiText).SetText(TXT_chequeNo.Text);
             (report.GetComponentByName("Text6") as StiText).SetText("(" + TXT_Amount.Text + ") - " + LBL_StringAmount.Text);
             (report.GetComponentByName("Text7") as StiText).SetText(TXT_Vajh.Text);
-            (report.GetComponentByName("Text11") as StiText).SetText("(" + sarrsed + ") " + LBL_StringDate.Text);
+            (report.GetComponentByName("Text11") as StiText).SetText("(" + sarresid + ") " + LBL_StringDate.Text);
             (report.GetComponentByName("Text18") as StiText).SetText("softvendor.example");
             (report.GetComponentByName("Text18") as StiText).Enabled = true;
             (report.GetComponentByName("Text18") as StiText).Printable = true;

@@ -16,7 +16,7 @@ namespace Cheque
         public static string softkey = "";
         public static string state = "";
         public static string Version = "";
-        public static bool PrintLAtin;
+        public static bool PrintLatin;
         public static int CurrentVersion;
 
         [STAThread]

@@ -325,7 +325,7 @@ namespace Cheque.Tests
 
             Assert.Equal(new[] { "soon", "mid", "late" }, order);
             Assert.Equal("پاس شده", Sql("select state from ChequeList where id = 'soon'"));
-            Assert.Empty(Modal(() => Call(_form, "GetCheuqeCount")));
+            Assert.Empty(Modal(() => Call(_form, "GetChequeCount")));
         }
 
         [Fact]
