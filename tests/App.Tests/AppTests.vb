@@ -52,16 +52,16 @@ Public Class AppTests
         Return main
     End Function
 
-    ' Job 1: the password dialog, then the MDI window with the splash inside.
-    <Fact> Sub Job1_PasswordOpensMdiWindowWithSplash()
+    ' The password dialog, then the MDI window with the splash inside.
+    <Fact> Sub PasswordOpensMdiWindowWithSplash()
         Using main = StartApp()
             Assert.Equal(1S, main.user)
             Assert.IsType(Of splash)(Assert.Single(main.MdiChildren))
         End Using
     End Sub
 
-    ' Job 2: the progress runs through its messages, the buttons appear, the first start sets the trial end.
-    <Fact> Sub Job2_SplashRunsMessagesShowsButtonsAndStartsTrial()
+    ' The progress runs through its messages, the buttons appear, the first start sets the trial end.
+    <Fact> Sub SplashRunsMessagesShowsButtonsAndStartsTrial()
         Dim messages As New List(Of String)
         Using sp As New splash
             Assert.Empty(Answering(Sub()
@@ -77,8 +77,8 @@ Public Class AppTests
         Assert.Equal(Today.AddMonths(1), CDate(Sql(Cfg, "select date from tblVers")))
     End Sub
 
-    ' Job 3: CHEQUE opens the Persian cheque form (Cheque.exe's Form1) inside the MDI window.
-    <Fact> Sub Job3_ChequeOpensForm1InMdiWindow()
+    ' CHEQUE opens the Persian cheque form (Cheque.exe's Form1) inside the MDI window.
+    <Fact> Sub ChequeOpensForm1InMdiWindow()
         File.Copy(Path.Combine(Dir, "seed", "data"), Path.Combine(Dir, "data"), True)
         Environment.CurrentDirectory = Dir
         Using main = StartApp()
@@ -106,8 +106,8 @@ Public Class AppTests
         End Using
     End Sub
 
-    ' Job 4: PERSONALIZATION and NUMBERING open the ticket window on the stored layout.
-    <Fact> Sub Job4_PersonalizationAndNumberingOpenBilletsOnARecord()
+    ' PERSONALIZATION and NUMBERING open the ticket window on the stored layout.
+    <Fact> Sub PersonalizationAndNumberingOpenBilletsOnARecord()
         Using main = StartApp()
             Click(main.MdiChildren(0), "Button2")
             Click(main.MdiChildren(0), "Button3")
@@ -117,8 +117,8 @@ Public Class AppTests
         End Using
     End Sub
 
-    ' Job 5: Tools > Print clean up page prints three pages and dates the cleaning today.
-    <Fact> Sub Job5_CleanUpPagePrintsThreePagesAndSetsDate()
+    ' Tools > Print clean up page prints three pages and dates the cleaning today.
+    <Fact> Sub CleanUpPagePrintsThreePagesAndSetsDate()
         Using main As New intro
             Dim preview As New PreviewPrintController
             CType(Fld(main, "_nettoyage"), PrintDocument).PrintController = preview
@@ -128,8 +128,8 @@ Public Class AppTests
         Assert.Equal(Today, CDate(Sql(Mdb, "select dateDernier from nettoyage")))
     End Sub
 
-    ' Job 6: Tools > Edit banks: a bank added, changed and deleted is saved; reopened, the list shows it.
-    <Fact> Sub Job6_BanksAddedChangedDeletedAreSaved()
+    ' Tools > Edit banks: a bank added, changed and deleted is saved; reopened, the list shows it.
+    <Fact> Sub BanksAddedChangedDeletedAreSaved()
         Dim names = Function(f As banque) CType(CType(Ctl(f, "grid"), DataGridView).DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) r("nomBanque")).ToArray()
         Using b As New banque
             b.Show()
@@ -163,8 +163,8 @@ Public Class AppTests
         Sql(Cfg, "INSERT INTO tblStatImpression VALUES (@0, @1, @2, 1, 1, @3, 7)", Today.AddDays(-days), qty, job, form)
     End Sub
 
-    ' Job 7: the SQL Server is out of reach, so config.ls serves; the range's rows are totalled by form.
-    <Fact> Sub Job7_ProductionReportTotalsByFormFromLocalFile()
+    ' The SQL Server is out of reach, so config.ls serves; the range's rows are totalled by form.
+    <Fact> Sub ProductionReportTotalsByFormFromLocalFile()
         Printed(1, 10, "A", "Check")
         Printed(2, 3, "B", "Check")
         Printed(3, 20, "C", "Tickets")

@@ -60,8 +60,8 @@ Public Class BilletsTests
         Return list.ToArray()
     End Function
 
-    ' Job 1: the window lists the records; choosing one shows its values.
-    <Fact> Sub Job1_ListsRecordsAndShowsTheChosenOne()
+    ' The window lists the records; choosing one shows its values.
+    <Fact> Sub ListsRecordsAndShowsTheChosenOne()
         AppTests.Sql(Mdb, "CREATE TEMP TABLE t AS SELECT * FROM Billets; UPDATE t SET id = 2, nomBillet = 'Zeta', nbLarge = 4; INSERT INTO Billets SELECT * FROM t")
         Using b = Open()
             Assert.Equal({"Sample ticket", "Zeta"}, Names(b))
@@ -73,8 +73,8 @@ Public Class BilletsTests
         End Using
     End Sub
 
-    ' Job 2: add (an empty name refused), modify and delete, each seen again in a reopened window.
-    <Fact> Sub Job2_AddModifyDeleteAreKeptAfterReopening()
+    ' Add (an empty name refused), modify and delete, each seen again in a reopened window.
+    <Fact> Sub AddModifyDeleteAreKeptAfterReopening()
         Using b = Open()
             AppTests.Ctl(b, "nbCopy").Text = "3"
             Dim refused = False
@@ -114,8 +114,8 @@ Public Class BilletsTests
         Assert.Equal(9, CInt(AppTests.Sql(Mdb, "SELECT nbBillets FROM Billets")))
     End Sub
 
-    ' Job 3: the colour, font and image buttons fill the fields and show the choice.
-    <Fact> Sub Job3_ColourFontAndImageButtonsFillFieldsAndShowThem()
+    ' The colour, font and image buttons fill the fields and show the choice.
+    <Fact> Sub ColourFontAndImageButtonsFillFieldsAndShowThem()
         ' The image alone in a new folder, and Open pressed after a second: Mono's file dialog can hang
         ' when closed while it still lists a folder.
         Dim image = Path.Combine(Directory.CreateDirectory(Path.GetTempFileName() & ".d").FullName, "logo.png")
@@ -145,8 +145,8 @@ Public Class BilletsTests
         End Using
     End Sub
 
-    ' Job 4: 12 tickets, 3 x 2 a sheet, from 1 with 5 digits and a prefix: two sheets in order.
-    <Fact> Sub Job4_PrintsTwelveTicketsOnTwoSheetsInOrder()
+    ' 12 tickets, 3 x 2 a sheet, from 1 with 5 digits and a prefix: two sheets in order.
+    <Fact> Sub PrintsTwelveTicketsOnTwoSheetsInOrder()
         Using b = Open()
             Layout(b, 12, 3, 2, "Normal")
             Assert.Equal({Numbers(1, 6), Numbers(7, 12)}, Print(b))
