@@ -132,10 +132,12 @@ namespace Cheque
             // shown, and the application either restarts or exits.
             if (HallValue >= 5 && Program.state != Program.GetHashString(Program.softkey + Program.GetHardDiskSerialNo()))
             {
-                ActivatorForm af = new ActivatorForm();
-                if (af.ShowDialog() == DialogResult.OK)
+                using (ActivatorForm af = new ActivatorForm())
                 {
-                    Application.Restart();
+                    if (af.ShowDialog() == DialogResult.OK)
+                    {
+                        Application.Restart();
+                    }
                 }
                 Application.Exit();
             }
@@ -764,14 +766,16 @@ namespace Cheque
                 int HallValue = int.Parse(_HallValue.ToString());
                 if (HallValue > 5 && Program.GetHashString(Program.softkey + Program.GetHardDiskSerialNo()) != Program.state)
                 {
-                    ActivatorForm af = new ActivatorForm();
-                    if (af.ShowDialog() == DialogResult.OK)
+                    using (ActivatorForm af = new ActivatorForm())
                     {
-                        Application.Restart();
-                    }
-                    else
-                    {
-                        MessageBox.Show("عملیات فعال سازی ناموفق بود", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error);
+                        if (af.ShowDialog() == DialogResult.OK)
+                        {
+                            Application.Restart();
+                        }
+                        else
+                        {
+                            MessageBox.Show("عملیات فعال سازی ناموفق بود", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error);
+                        }
                     }
                 }
                 else
@@ -921,10 +925,12 @@ namespace Cheque
 
         private void PIC_Active_Click(object sender, EventArgs e)
         {
-            ActivatorForm af = new ActivatorForm();
-            if (af.ShowDialog() == DialogResult.OK)
+            using (ActivatorForm af = new ActivatorForm())
             {
-                Application.Restart();
+                if (af.ShowDialog() == DialogResult.OK)
+                {
+                    Application.Restart();
+                }
             }
         }
 

@@ -106,22 +106,22 @@ Partial Public Class billets
     End Sub
 
     Private Sub btnAdd_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAdd.Click
-        Dim frmNom As New newRecName
-        If frmNom.ShowDialog() = DialogResult.OK Then
-            Me.BindingContext(DsBillets, "Billets").EndCurrentEdit()
-            ' The current values go into a new row of DsBillets2, which DABillets inserts.
-            DsBillets2.Clear()
-            Dim nouveau As DSBillets.BilletsRow = DsBillets2.Billets.NewBilletsRow()
-            If DsBillets.Billets.Rows.Count > 0 Then nouveau.ItemArray = DsBillets.Billets(0).ItemArray
-            nouveau.nomBillet = frmNom.newName.Text
-            DsBillets2.Billets.AddBilletsRow(nouveau)
-            DABillets.Update(DsBillets2)
-            cnnData.Open()
-            Dim idNouveau As Integer = OleDbCommand2.ExecuteScalar()
-            cnnData.Close()
-            chargeListe(idNouveau)
-        End If
-        frmNom.Dispose()
+        Using frmNom As New newRecName
+            If frmNom.ShowDialog() = DialogResult.OK Then
+                Me.BindingContext(DsBillets, "Billets").EndCurrentEdit()
+                ' The current values go into a new row of DsBillets2, which DABillets inserts.
+                DsBillets2.Clear()
+                Dim nouveau As DSBillets.BilletsRow = DsBillets2.Billets.NewBilletsRow()
+                If DsBillets.Billets.Rows.Count > 0 Then nouveau.ItemArray = DsBillets.Billets(0).ItemArray
+                nouveau.nomBillet = frmNom.newName.Text
+                DsBillets2.Billets.AddBilletsRow(nouveau)
+                DABillets.Update(DsBillets2)
+                cnnData.Open()
+                Dim idNouveau As Integer = OleDbCommand2.ExecuteScalar()
+                cnnData.Close()
+                chargeListe(idNouveau)
+            End If
+        End Using
     End Sub
 
     Private Sub btnMod_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnMod.Click

@@ -40,6 +40,7 @@ Public Class intro
         Dim o As New frmLoggin
         o.ShowDialog()
         user = o.userType
+        o.Dispose()
         Dim sp As New splash
         ' MdiParent must be set before Show. It works only because the designer makes this form an
         ' MDI container.
@@ -228,6 +229,7 @@ Public Class intro
         ' ShowDialog blocks the menu until the report closes. It is not an MDI child.
         f = New frmDataRapport
         f.ShowDialog()
+        f.Dispose()
 
     End Sub
 End Class

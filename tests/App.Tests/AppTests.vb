@@ -39,11 +39,14 @@ Public Class AppTests
         End While
     End Sub
 
+    Shared Login As Form
+
     ''' <summary>Starts the MDI window as App.exe does, gives the password and waits for the splash's buttons.</summary>
     Shared Function StartApp() As intro
         Dim main As New intro
         Assert.Empty(Answering(Sub() main.Show(), Sub(f)
                                                    If TypeOf f Is frmLoggin AndAlso f.Visible Then
+                                                       Login = f
                                                        Ctl(f, "password").Text = Pass
                                                        Click(f, "btnOk")
                                                    End If
@@ -56,6 +59,8 @@ Public Class AppTests
     <Fact> Sub PasswordOpensMdiWindowWithSplash()
         Using main = StartApp()
             Assert.Equal(1S, main.user)
+            ' Disposed once read: else Mono's finalizer lays out its text boxes after their fonts and ends the process.
+            Assert.True(Login.IsDisposed)
             Assert.IsType(Of splash)(Assert.Single(main.MdiChildren))
         End Using
     End Sub

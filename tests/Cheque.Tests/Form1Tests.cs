@@ -395,9 +395,11 @@ namespace Cheque.Tests
         {
             Start();
             string systemId = null;
-            bool stayed = false;
-            var shown = Modal(() => Click(_form, "PIC_Active_Click"), f =>
+            bool stayed = false, disposed = false;
+            Form dialog = null;
+            var shown = Modal(() => { Click(_form, "PIC_Active_Click"); disposed = dialog.IsDisposed; }, f =>
             {
+                dialog = f;
                 systemId = Field<TextBox>(f, "TXT_SystemId").Text;
                 Click(f, "BTN_Active_Click");
                 Field<TextBox>(f, "TXT_Serial").Text = "S-1";
@@ -409,6 +411,8 @@ namespace Cheque.Tests
 
             Assert.Equal(new[] { Activation, "فعال سازی", "فعال سازی" }, shown);
             Assert.True(stayed);
+            // Disposed once closed: else Mono's finalizer lays out its text boxes after their fonts and ends the process.
+            Assert.True(disposed);
             Assert.Equal(Program.GetHardDiskSerialNo(), systemId);
             Assert.NotEmpty(systemId);
             Assert.Equal("|", Sql("select serial || '|' || state from setting_tb"));
